@@ -1,0 +1,19 @@
+' The main window: one button per work window, each opened through its default instance, as the
+' forms reach each other that way.
+Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button4 As New Button With {.Text = "SABIT BILGILER", .Dock = DockStyle.Top, .Height = 40}
+
+    Public Sub New()
+        Text = "DALNEFEN"
+        ClientSize = New Size(300, 200)
+        StartPosition = FormStartPosition.CenterScreen
+        Controls.Add(Button4)
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
+        Form4.ShowDialog()
+    End Sub
+
+End Class
