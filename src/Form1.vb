@@ -4,16 +4,21 @@ Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents Button4 As New Button With {.Text = "SABIT BILGILER", .Dock = DockStyle.Top, .Height = 40}
+    Friend WithEvents Button5 As New Button With {.Text = "OGRENCI KAYIT ISLEMLERI", .Dock = DockStyle.Top, .Height = 40}
 
     Public Sub New()
         Text = "DALNEFEN"
         ClientSize = New Size(300, 200)
         StartPosition = FormStartPosition.CenterScreen
-        Controls.Add(Button4)
+        Controls.AddRange({Button5, Button4})
     End Sub
 
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
         Form4.ShowDialog()
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button5.Click
+        Form5.ShowDialog()
     End Sub
 
 End Class

@@ -432,10 +432,8 @@ Public Class Form5
 
         ' The database file is resolved from the current directory, not the executable's folder.
         Dim connectionstr As String = My.Computer.FileSystem.CurrentDirectory + "\bilsem_data.MDB"
-        Dim EngineType As New Guid("00000100-0000-0010-8000-00AA006D2EA4")
-        Dim obj_DBEngine As DAO.DBEngine
+        Dim obj_DBEngine As New DAO.DBEngine
         Dim db As DAO.Database
-        obj_DBEngine = Activator.CreateInstance(System.Type.GetTypeFromCLSID(EngineType))
         db = obj_DBEngine.OpenDatabase(connectionstr)
         Dim adlar(10) As DAO.Field
         Dim brs As DAO.Recordset

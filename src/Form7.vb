@@ -6,7 +6,7 @@ Public Class Form7
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
@@ -16,7 +16,7 @@ Public Class Form7
         ' With no rows there is nothing to search, so the window closes.
         If Form5.OgrencilerDataGridView.Rows.Count = 0 Then
             Call MsgBox("          Henuz Listenizde Hicbir Ogrenci Yok.", MsgBoxStyle.OkOnly, "Ogrenci Yok")
-            Me.Dispose()
+            Me.Close()
             Exit Sub
         End If
         If Len(Trim(TextBox1.Text)) = 0 Then
@@ -41,7 +41,7 @@ Public Class Form7
             End If
         Next
         If bulunan_ogrenci = True Then
-            Me.Dispose()
+            Me.Close()
         Else
             MsgBox("          Yazdiginiz " + Trim(TextBox1.Text) + " Adi veya Soyadi Ogrenciler Arasinda Bulunamadi. (Ogrencinizin Adinda/Soyadinda Turkce Karakterler Varsa Bunlara Dikkat Edip Tekrar Arayin. Orn: Çelik yerine Celik gibi)", MsgBoxStyle.OkOnly, "Kayit Bulunamadi")
         End If

@@ -4,7 +4,7 @@ Public Class Form4Tests
 
     <Fact>
     Public Sub AyarlarKaydedilirVeGeriOkunur()
-        Dim f = Ac(New Form4())
+        Dim f = Ac(My.MyProject.Forms.Form4)
         f.NumericUpDown1.Value = 3
         f.NumericUpDown34.Value = 4
         f.NumericUpDown35.Value = 6
@@ -19,7 +19,7 @@ Public Class Form4Tests
         ' The 34, 36, 35 crossing: NumericUpDown36 is stored in max1 and NumericUpDown35 in kacar1.
         Assert.Equal({"4|9|6"}, Sorgu("SELECT secim1, max1, kacar1 FROM kurum_bilgi1"))
 
-        Dim g = Ac(New Form4())
+        Dim g = Ac(My.MyProject.Forms.Form4)
         Assert.Equal(3D, g.NumericUpDown1.Value)
         Assert.Equal(4D, g.NumericUpDown34.Value)
         Assert.Equal(6D, g.NumericUpDown35.Value)
@@ -31,7 +31,7 @@ Public Class Form4Tests
 
     <Fact>
     Public Sub DersEklenirBosVeAyniAdReddedilir()
-        Dim f = Ac(New Form4())
+        Dim f = Ac(My.MyProject.Forms.Form4)
         f.TextBox6.Text = " FIZIK "
         f.Button18.PerformClick()
         f.TextBox6.Text = "FIZIK"
@@ -49,7 +49,7 @@ Public Class Form4Tests
 
     <Fact>
     Public Sub SecilenDersSilinir()
-        Dim f = Ac(New Form4())
+        Dim f = Ac(My.MyProject.Forms.Form4)
         For Each ad In {"A", "B", "C"}
             f.TextBox6.Text = ad
             f.Button18.PerformClick()
@@ -68,7 +68,7 @@ Public Class Form4Tests
 
     <Fact>
     Public Sub TumDerslerSilinir()
-        Dim f = Ac(New Form4())
+        Dim f = Ac(My.MyProject.Forms.Form4)
         For Each ad In {"A", "B"}
             f.TextBox6.Text = ad
             f.Button18.PerformClick()

@@ -14,9 +14,14 @@ Public MustInherit Class TestOrtami
     Protected ReadOnly Basliklar As New List(Of String)
     ' The answer given to the next message boxes.
     Protected Cevap As DialogResult = DialogResult.OK
+    ' What the test does in the next window of type DiyalogTipi that a form opens modally.
+    Protected DiyalogTipi As Type
+    Protected Diyalog As Action(Of Form)
     Private WithEvents Zamanlayici As New Timer With {.Interval = 20}
 
     Protected Sub New()
+        ' The program's users work in Turkish: UCase maps i to İ there.
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("tr-TR")
         Directory.CreateDirectory(Klasor)
         Environment.CurrentDirectory = Klasor
         Zamanlayici.Start()
@@ -27,6 +32,11 @@ Public MustInherit Class TestOrtami
             If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
                 Basliklar.Add(f.Text)
                 f.DialogResult = Cevap
+            ElseIf Diyalog IsNot Nothing AndAlso f.GetType() Is DiyalogTipi AndAlso f.Visible Then
+                ' Run from the message loop, not inside Tick, so that the timer still answers
+                ' the message boxes the action opens.
+                f.BeginInvoke(Diyalog, f)
+                Diyalog = Nothing
             End If
         Next
     End Sub
@@ -38,10 +48,25 @@ Public MustInherit Class TestOrtami
         Return form
     End Function
 
+    ' Raises a control's event the way a click or a double-click of the user does.
+    Protected Shared Sub Olay(kontrol As Control, yontem As String, e As EventArgs)
+        kontrol.GetType().GetMethod(yontem, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(kontrol, {e})
+    End Sub
+
+    ' A user's double-click on a grid row: the row becomes the current one first.
+    Protected Shared Sub CiftTikla(grid As DataGridView, satir As Integer)
+        grid.CurrentCell = grid.Rows(satir).Cells(0)
+        Olay(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, satir))
+    End Sub
+
+    Protected Shared Function Veri(ad As String) As String
+        Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "veri", ad)
+    End Function
+
+    ' Runs SQL on the program's database in the test folder (made from its schema when missing).
     Protected Function Sorgu(sql As String) As List(Of String)
         Dim satirlar As New List(Of String)
-        Using baglanti As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(Klasor, "bilsem_data.MDB")), komut = baglanti.CreateCommand()
-            baglanti.Open()
+        Using baglanti = Baglan("bilsem_data.MDB", "bilsem_data"), komut = baglanti.CreateCommand()
             komut.CommandText = sql
             Using okuyucu = komut.ExecuteReader()
                 While okuyucu.Read()
@@ -56,6 +81,10 @@ Public MustInherit Class TestOrtami
         Zamanlayici.Dispose()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
+        Next
+        ' The default instances that are hidden, not closed, too (m_Form7 and the like).
+        For Each alan In GetType(My.MyProject.MyForms).GetFields()
+            CType(alan.GetValue(My.MyProject.Forms), Form)?.Dispose()
         Next
         Environment.CurrentDirectory = eskiKlasor
         Directory.Delete(Klasor, True)
