@@ -3,6 +3,9 @@ Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The red and green of the legend beside the grid.
+        Renk_Kirmizi = Panel3.BackColor
+        Renk_Yesil = Panel2.BackColor
         islemyapildimi = False
         Me.Atama_ders_adlariTableAdapter.Fill(Me.Bilsem_dataDataSet1.atama_ders_adlari)
         Me.Atama_sinif_dersTableAdapter.Fill(Me.Bilsem_dataDataSet1.atama_sinif_ders)
@@ -400,6 +403,8 @@ Partial Public Class Form2
         End If
         ' This is set after either path. Form2_Load resets it to False.
         islemyapildimi = True
+        ' Mono does not repaint a cell whose style alone changed, such as the name marker.
+        DataGridView1.Invalidate()
     End Sub
 
     ''' <summary>
@@ -451,5 +456,42 @@ Partial Public Class Form2
     Private Sub Label10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label10.Click
         ' Form9 shows the pupils without choices, which are collected in Form2_Load.
         Form9.ShowDialog()
+    End Sub
+    ''' <summary>
+    ''' Saves what Form2_Load and Form10_Load read back: each table is emptied and written anew.
+    ''' </summary>
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Dim dersler As String
+        Dim sayi As Integer
+        AtamalarTableAdapter.tumunusil()
+        For Each satir As DataGridViewRow In DataGridView1.Rows
+            dersler = ""
+            sayi = 0
+            For k = secimbasi To secimsonu
+                If satir.Cells(k).Style.BackColor = Renk_Yesil Then
+                    dersler = If(dersler = "", "", dersler & "~") & Trim(satir.Cells(k).Value)
+                    sayi = sayi + 1
+                End If
+            Next
+            AtamalarTableAdapter.Insert(Trim(satir.Cells(1).Value), Trim(satir.Cells(2).Value), dersler, sayi)
+        Next
+        ' Group columns as Form2_Load reads them: name, hours, teacher, branch, count, limit, groups.
+        GruplarTableAdapter.tumunusil()
+        For Each satir As DataGridViewRow In DataGridView2.Rows
+            GruplarTableAdapter.Insert(satir.Cells(0).Value, satir.Cells(2).Value, satir.Cells(3).Value, satir.Cells(4).Value, satir.Cells(5).Value, satir.Cells(6).Value, satir.Cells(7).Value, Nothing)
+        Next
+        tablokaydet(Atama_ogrenci_sinifTableAdapter, sinifatamatut)
+        tablokaydet(Atama_sinif_dersTableAdapter, sinifdersatamatut)
+        tablokaydet(Atama_ogretmen_dersTableAdapter, ogretmenatamatut)
+        tablokaydet(Atama_ders_adlariTableAdapter, dersadlari)
+        islemyapildimi = False
+        MsgBox("ATAMALARINIZ BAŞARIYLA KAYDEDİLDİ", 0, "İŞLEM BAŞARILI")
+    End Sub
+
+    Private Sub tablokaydet(ByVal adapter As SqliteTableAdapter, ByVal grid As DataGridView)
+        adapter.tumunusil()
+        For Each satir As DataGridViewRow In grid.Rows
+            adapter.Insert(satir.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value).ToArray())
+        Next
     End Sub
 End Class

@@ -286,11 +286,10 @@ Partial Public Class Form2
             If DataGridView3.Rows.Count > 0 Then
                 For i = 0 To DataGridView3.Rows.Count - 1
                     ' Cells 0 and 1 of DataGridView3 are matched against the deleted group's
-                    ' teacher and branch. Cell 3 drops by one per deleted group, not by the
-                    ' group's hours.
+                    ' teacher and branch. Cell 3 drops by the deleted group's hours.
                     If Trim(DataGridView3.Rows(i).Cells(0).Value) = saat And Trim(DataGridView3.Rows(i).Cells(1).Value) = hds Then
                         vakitbulunduz = DataGridView3.Rows(i).Cells(3).Value
-                        vakitbulunduz = vakitbulunduz - 1
+                        vakitbulunduz = vakitbulunduz - saatahds
                         DataGridView3.Rows(i).Cells(3).Value = vakitbulunduz
 
                     End If
@@ -600,6 +599,7 @@ Partial Public Class Form2
         sinifbelirle()
         islemyapildimi = True
         ExcelBekle.Visible = False
+        DataGridView1.Invalidate()
 
 
         Return 1

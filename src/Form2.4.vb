@@ -177,7 +177,7 @@ Partial Public Class Form2
                                     If kalanhds = maxhds Then
                                         sinifduzey = duzeybul(sinifkodu)
                                         dvsurekli = siniftut.Rows(index).Cells(4).Value
-                                        siniftut.Rows.Add(sinifkodu, sinifduzey, kodicin, "1", kapasitebul(sinifkodu), dvsurekli)
+                                        siniftut.Rows.Add(sinifkodu, sinifduzey, kodicin, "1", kapasitebul(sinifkodu))
                                         sinifatamatut.Rows.Add(seckodu, sinif, sinifkodu & "|" & sinifduzey)
                                         bulundu = True
                                         Exit For
@@ -453,5 +453,43 @@ Partial Public Class Form2
         End If
 
         Return 1
+    End Function
+    ''' <summary>
+    ''' Counts the teachers other than ogretmen (name and branch joined) whose "|"-list of codes in
+    ''' ogretmenatamatut holds kod, so that one teacher keeps one number of a grade~course and the
+    ''' next teacher takes the next number.
+    ''' </summary>
+    Function derssay(ByVal kod As String, ByVal ogretmen As String) As Integer
+        Dim say As Integer = 0
+        For Each satir As DataGridViewRow In ogretmenatamatut.Rows
+            If Trim(satir.Cells(0).Value) & Trim(satir.Cells(1).Value) <> ogretmen And Split(Trim(satir.Cells(2).Value), "|").Contains(kod) Then
+                say = say + 1
+            End If
+        Next
+        Return say
+    End Function
+    ''' <summary>
+    ''' Gives a class's grade~course item its numbered code. Where several teachers share the item
+    ''' (sinifdersicin), the first code whose used hours (column 3) plus hds stay within its limit
+    ''' (column 2) is taken and its used hours grow by hds; otherwise the one code of kuyrugu1ler.
+    ''' "" when no code fits.
+    ''' </summary>
+    Function uygundersibul(ByVal ders As String, ByVal hds As Integer) As String
+        Dim paylasilan As Boolean = False
+        For Each satir As DataGridViewRow In sinifdersicin.Rows
+            If satir.Cells(0).Value = ders Then
+                paylasilan = True
+                If CInt(satir.Cells(3).Value) + hds <= CInt(satir.Cells(2).Value) Then
+                    satir.Cells(3).Value = CInt(satir.Cells(3).Value) + hds
+                    Return satir.Cells(1).Value
+                End If
+            End If
+        Next
+        If paylasilan = False Then
+            For Each satir As DataGridViewRow In kuyrugu1ler.Rows
+                If satir.Cells(0).Value = ders Then Return satir.Cells(1).Value
+            Next
+        End If
+        Return ""
     End Function
 End Class

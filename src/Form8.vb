@@ -24,7 +24,7 @@ Public Class Form8
         ' character.
         Form2.ogretmenhdsisle(value, value2, hds, CInt(satirno.Text), CChar(grupsayisiguncelle.Text), CInt(yenigrupsayisi.Text), bakilacakgrup.Text)
 
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 
