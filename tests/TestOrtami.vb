@@ -54,9 +54,9 @@ Public MustInherit Class TestOrtami
     End Sub
 
     ' A user's double-click on a grid row: the row becomes the current one first.
-    Protected Shared Sub CiftTikla(grid As DataGridView, satir As Integer)
-        grid.CurrentCell = grid.Rows(satir).Cells(0)
-        Olay(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, satir))
+    Protected Shared Sub CiftTikla(grid As DataGridView, satir As Integer, Optional sutun As Integer = 0)
+        grid.CurrentCell = grid.Rows(satir).Cells(sutun)
+        Olay(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(sutun, satir))
     End Sub
 
     Protected Shared Function Veri(ad As String) As String
