@@ -14,13 +14,14 @@ Public Module Veri
     End Function
 
     ' Adds the table that the schema script defines to the DataSet, with its columns in the
-    ' script's order; INTEGER columns hold Integer, the rest String.
+    ' script's order; INTEGER columns hold Integer, the rest String. A table that the script
+    ' does not define has no columns.
     Public Function TabloEkle(ByVal ds As DataSet, ByVal semaAdi As String, ByVal tabloAdi As String) As DataTable
         Dim m = Regex.Match(Sema(semaAdi), "CREATE TABLE " & tabloAdi & " \((.*?)\);")
         Dim tablo As New DataTable(tabloAdi)
-        For Each kolon In m.Groups(1).Value.Split(","c)
+        For Each kolon In If(m.Success, m.Groups(1).Value.Split(","c), {})
             Dim parca = kolon.Trim().Split(" "c)
-            tablo.Columns.Add(parca(0), If(parca(1) = "INTEGER", GetType(Integer), GetType(String)))
+            tablo.Columns.Add(parca(0).Trim(""""c), If(parca(1) = "INTEGER", GetType(Integer), GetType(String)))
         Next
         ds.Tables.Add(tablo)
         Return tablo

@@ -75,6 +75,11 @@ Namespace DAO
             End Using
             Buffer.Clear()
         End Sub
+
+        ' Records are written at Update, so closing only drops a record not yet written.
+        Public Sub Close()
+            Buffer.Clear()
+        End Sub
     End Class
 
     Public Class Field
