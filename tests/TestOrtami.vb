@@ -63,10 +63,10 @@ Public MustInherit Class TestOrtami
         Return Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "veri", ad)
     End Function
 
-    ' Runs SQL on the program's database in the test folder (made from its schema when missing).
-    Protected Function Sorgu(sql As String) As List(Of String)
+    ' Runs SQL on a database of the program in the test folder (made from its schema when missing).
+    Protected Function Sorgu(sql As String, Optional dosya As String = "bilsem_data.MDB", Optional semaAdi As String = "bilsem_data") As List(Of String)
         Dim satirlar As New List(Of String)
-        Using baglanti = Baglan("bilsem_data.MDB", "bilsem_data"), komut = baglanti.CreateCommand()
+        Using baglanti = Baglan(dosya, semaAdi), komut = baglanti.CreateCommand()
             komut.CommandText = sql
             Using okuyucu = komut.ExecuteReader()
                 While okuyucu.Read()
