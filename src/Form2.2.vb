@@ -484,7 +484,6 @@ Partial Public Class Form2
         tablokaydet(Atama_sinif_dersTableAdapter, sinifdersatamatut)
         tablokaydet(Atama_ogretmen_dersTableAdapter, ogretmenatamatut)
         tablokaydet(Atama_ders_adlariTableAdapter, dersadlari)
-        islemyapildimi = False
         MsgBox("ATAMALARINIZ BAŞARIYLA KAYDEDİLDİ", 0, "İŞLEM BAŞARILI")
     End Sub
 

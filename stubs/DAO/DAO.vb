@@ -1,5 +1,5 @@
 ' Stand-in for the DAO database engine (outside code that can't be had here). It keeps only what
-' the program calls: OpenDatabase, OpenRecordset on a table, Fields, AddNew and Update. Records
+' the program calls: OpenDatabase, OpenRecordset on a table, Fields, AddNew, Update and Close. Records
 ' are written for real into the SQLite file that the path names, through Mono.Data.Sqlite.
 Imports Mono.Data.Sqlite
 
