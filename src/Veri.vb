@@ -98,3 +98,14 @@ Public MustInherit Class SqliteTableAdapter
         Return k
     End Function
 End Class
+
+' What both TableAdapterManagers hold of the designers' settings; nothing here calls UpdateAll.
+Public MustInherit Class SqliteTableAdapterManager
+    Public Enum UpdateOrderOption
+        InsertUpdateDelete = 0
+    End Enum
+
+    Public Property UpdateOrder As UpdateOrderOption
+    Public Property BackupDataSetBeforeUpdate As Boolean
+    Public Property Connection As IDbConnection
+End Class

@@ -104,13 +104,8 @@ Namespace bilsem_dataDataSet1TableAdapters
 
     ' Holds what the designers set; nothing here calls UpdateAll.
     Public Class TableAdapterManager
-        Public Enum UpdateOrderOption
-            InsertUpdateDelete = 0
-        End Enum
+        Inherits SqliteTableAdapterManager
 
-        Public Property UpdateOrder As UpdateOrderOption
-        Public Property BackupDataSetBeforeUpdate As Boolean
-        Public Property Connection As IDbConnection
         Public Property ogrencilerTableAdapter As ogrencilerTableAdapter
         Public Property verilen_derslerTableAdapter As verilen_derslerTableAdapter
         Public Property kurum_bilgi1TableAdapter As kurum_bilgi1TableAdapter

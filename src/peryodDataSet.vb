@@ -113,13 +113,8 @@ Namespace peryodDataSetTableAdapters
 
     ' Holds what the designer sets; nothing here calls UpdateAll.
     Public Class TableAdapterManager
-        Public Enum UpdateOrderOption
-            InsertUpdateDelete = 0
-        End Enum
+        Inherits SqliteTableAdapterManager
 
-        Public Property UpdateOrder As UpdateOrderOption
-        Public Property BackupDataSetBeforeUpdate As Boolean
-        Public Property Connection As IDbConnection
         Public Property CARSAF_SAATTableAdapter As Object
         Public Property GUN_OGRETMENTableAdapter As GUN_OGRETMENTableAdapter
         Public Property GUN_SINIFTableAdapter As GUN_SINIFTableAdapter
