@@ -106,7 +106,6 @@ Partial Public Class Form2
         Dim maxhds As Integer
         Dim kalanhds As Integer
         Dim durumuzunluk As Integer
-        Dim dvsurekli As Integer
         ' Sorting by column 0 means the lookups below that stop at the first match pick the
         ' lowest-sorting row.
         DataGridView2.Sort(DataGridView2.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
@@ -176,7 +175,6 @@ Partial Public Class Form2
                                     ' scan goes on to older sections.
                                     If kalanhds = maxhds Then
                                         sinifduzey = duzeybul(sinifkodu)
-                                        dvsurekli = siniftut.Rows(index).Cells(4).Value
                                         siniftut.Rows.Add(sinifkodu, sinifduzey, kodicin, "1", kapasitebul(sinifkodu))
                                         sinifatamatut.Rows.Add(seckodu, sinif, sinifkodu & "|" & sinifduzey)
                                         bulundu = True

@@ -1,7 +1,6 @@
 ' The project's own data layer, written in place of the generated typed DataSet code that the first
 ' commit lacks: each database is a SQLite file under the current directory, made from its schema
 ' script (shipped beside the code and embedded in the program) when the file is missing.
-Imports System.Text.RegularExpressions
 Imports Mono.Data.Sqlite
 
 Public Module Veri

@@ -1,6 +1,5 @@
 ' Test helpers: each test works in a new temporary folder (the program's current directory, so a
 ' new bilsem_data.MDB is made there), and the message boxes that the forms open are answered.
-Imports System.IO
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
