@@ -463,6 +463,8 @@ Partial Public Class Form2
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim dersler As String
         Dim sayi As Integer
+        ' Form2_Load does not fill the class grids, so they are built from the assignment shown.
+        sinifbelirle()
         AtamalarTableAdapter.tumunusil()
         For Each satir As DataGridViewRow In DataGridView1.Rows
             dersler = ""

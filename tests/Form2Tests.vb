@@ -1,4 +1,4 @@
-' Form2 (OGRENCI GRUPLAMA) with Form8 and Form9: each job through the real forms and data layer
+﻿' Form2 (OGRENCI GRUPLAMA) with Form8 and Form9: each job through the real forms and data layer
 ' on a new database with two grades, two days, four teachers and more pupils than a group holds.
 Public Class Form2Tests
     Inherits TestOrtami
@@ -134,6 +134,7 @@ Public Class Form2Tests
         Assert.Equal(6, Sorgu("SELECT * FROM atama_sinif_ders").Count)
         Assert.Equal(f.dersadlari.Rows.Count, Sorgu("SELECT * FROM atama_ders_adlari").Count)
         Assert.Contains("Elif|FEN|5~FEN~1|6~FEN~1|2|2", Sorgu("SELECT * FROM atama_ogretmen_ders"))
+        Dim siniflar = SinifTablolari()
         f.Dispose()
 
         Dim g = Ac(My.MyProject.Forms.Form2)
@@ -142,7 +143,14 @@ Public Class Form2Tests
         Assert.True(Yesil(g, 0, 0))
         Assert.True(Yesil(g, 1, 5))
         Assert.Equal(10, Yuk(g, "Elif"))
+        ' Saved again with no change, the class assignment stays as it was.
+        g.Button3.PerformClick()
+        Assert.Equal(siniflar, SinifTablolari())
     End Sub
+
+    Private Function SinifTablolari() As List(Of String)
+        Return {"atama_ogrenci_sinif", "atama_sinif_ders", "atama_ogretmen_ders", "atama_ders_adlari"}.SelectMany(Function(t) Sorgu("SELECT '" & t & "', * FROM " & t)).ToList()
+    End Function
 
     ' The rules the assignment rests on.
     <Fact>
