@@ -15,6 +15,10 @@ Partial Public Class Form4
         ' The course list is kept in ascending name order. The same sort is applied again after
         ' each reload in the add and delete handlers.
         Verilen_derslerDataGridView.Sort(Verilen_derslerDataGridView.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
+        ' A level box that was never chosen shows its first item, "SECINIZ", and is saved as that.
+        For Each kutu As ComboBox In {ComboBox1, ComboBox2, ComboBox3, ComboBox4, ComboBox5, ComboBox6, ComboBox7, ComboBox8, ComboBox9, ComboBox10, ComboBox11, ComboBox12}
+            kutu.SelectedIndex = 0
+        Next
 
 
         ' Every read below is nested under this check, so the level and portal values load only

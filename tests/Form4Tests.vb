@@ -25,6 +25,8 @@ Public Class Form4Tests
         Assert.Equal(6D, g.NumericUpDown35.Value)
         Assert.Equal(9D, g.NumericUpDown36.Value)
         Assert.Equal(g.ComboBox1.Items(3), g.ComboBox1.SelectedItem)
+        ' A level never chosen stays at "SECINIZ".
+        Assert.Equal("SECINIZ", g.ComboBox2.SelectedItem)
         Assert.Equal("kullanici", g.TextBox1.Text)
         Assert.Equal("parola", g.TextBox2.Text)
     End Sub
