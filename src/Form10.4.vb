@@ -1246,8 +1246,10 @@ Partial Public Class Form10
             Application.DoEvents()
             atamaindex = atamaindex + 1
         End If
-        ' Closes the recordset only after the last block of the lesson has been written.
+        ' Closes the recordset and the database only after the last block of the lesson has been
+        ' written.
         rs.Close()
+        db.Close()
         ' The result is 1 whenever the function returns normally, whether it wrote several rows or
         ' none, so it says nothing about how many blocks were added.
         tablo_atama_isle_eski = 1

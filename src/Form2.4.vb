@@ -311,11 +311,11 @@ Partial Public Class Form2
         If sinifdersicin.Rows.Count > 0 And kuyrugu1ler.Rows.Count > 0 Then
             ' The For bounds are fixed on entry, so only rows present before the loop are visited
             ' and rows added below are not rescanned. Each visited row pulls in the kuyrugu1ler
-            ' rows with the same prefix.
+            ' rows with the same prefix, each code once.
             For index = sinifdersicin.Rows.Count - 1 To 0 Step -1
                 kodicin = sinifdersicin.Rows(index).Cells(0).Value
                 For sirano = 0 To kuyrugu1ler.Rows.Count - 1
-                    If kodicin = kuyrugu1ler.Rows(sirano).Cells(0).Value Then
+                    If kodicin = kuyrugu1ler.Rows(sirano).Cells(0).Value And Not sinifdersicin.Rows.Cast(Of DataGridViewRow).Any(Function(r) r.Cells(1).Value = kuyrugu1ler.Rows(sirano).Cells(1).Value) Then
                         sinifdersicin.Rows.Add(kuyrugu1ler.Rows(sirano).Cells(0).Value, kuyrugu1ler.Rows(sirano).Cells(1).Value, kuyrugu1ler.Rows(sirano).Cells(2).Value, "0")
                     End If
                 Next

@@ -69,78 +69,76 @@ Partial Public Class Form4
             NumericUpDown35.Value = Kurum_bilgi1DataGridView.Rows(0).Cells(35).Value
             NumericUpDown36.Value = Kurum_bilgi1DataGridView.Rows(0).Cells(34).Value
 
-            ' This is a substring match, not an exact one. The loop does not stop at the first
-            ' hit, so when the stored text occurs in several items, the last one in list order is
-            ' selected. If nothing matches, the selection is left as it was. The same rule applies
-            ' to the twelve loops below.
+            ' The stored text selects the item equal to it. If nothing matches, the selection is
+            ' left as it was. The same rule applies to the twelve loops below.
             For Each cmb As Object In ComboBox1.Items
-                If cmb.ToString.Contains(SeviyelerDataGridView.Rows(0).Cells(0).Value) Then
+                If cmb.ToString = SeviyelerDataGridView.Rows(0).Cells(0).Value Then
                     ComboBox1.SelectedItem = cmb
                 End If
             Next
 
             For Each cmb As Object In ComboBox2.Items
-                If cmb.ToString.Contains(SeviyelerDataGridView.Rows(0).Cells(1).Value) Then
+                If cmb.ToString = SeviyelerDataGridView.Rows(0).Cells(1).Value Then
                     ComboBox2.SelectedItem = cmb
                 End If
             Next
 
             For Each cmb As Object In ComboBox3.Items
-                If cmb.ToString.Contains(SeviyelerDataGridView.Rows(0).Cells(2).Value) Then
+                If cmb.ToString = SeviyelerDataGridView.Rows(0).Cells(2).Value Then
                     ComboBox3.SelectedItem = cmb
                 End If
             Next
 
             For Each cmb As Object In ComboBox4.Items
-                If cmb.ToString.Contains(SeviyelerDataGridView.Rows(0).Cells(3).Value) Then
+                If cmb.ToString = SeviyelerDataGridView.Rows(0).Cells(3).Value Then
                     ComboBox4.SelectedItem = cmb
                 End If
             Next
 
             For Each cmb As Object In ComboBox5.Items
-                If cmb.ToString.Contains(SeviyelerDataGridView.Rows(0).Cells(4).Value) Then
+                If cmb.ToString = SeviyelerDataGridView.Rows(0).Cells(4).Value Then
                     ComboBox5.SelectedItem = cmb
                 End If
             Next
 
             For Each cmb As Object In ComboBox6.Items
-                If cmb.ToString.Contains(SeviyelerDataGridView.Rows(0).Cells(5).Value) Then
+                If cmb.ToString = SeviyelerDataGridView.Rows(0).Cells(5).Value Then
                     ComboBox6.SelectedItem = cmb
                 End If
             Next
 
             For Each cmb As Object In ComboBox7.Items
-                If cmb.ToString.Contains(SeviyelerDataGridView.Rows(0).Cells(6).Value) Then
+                If cmb.ToString = SeviyelerDataGridView.Rows(0).Cells(6).Value Then
                     ComboBox7.SelectedItem = cmb
                 End If
             Next
 
             For Each cmb As Object In ComboBox8.Items
-                If cmb.ToString.Contains(SeviyelerDataGridView.Rows(0).Cells(7).Value) Then
+                If cmb.ToString = SeviyelerDataGridView.Rows(0).Cells(7).Value Then
                     ComboBox8.SelectedItem = cmb
                 End If
             Next
 
             For Each cmb As Object In ComboBox9.Items
-                If cmb.ToString.Contains(SeviyelerDataGridView.Rows(0).Cells(8).Value) Then
+                If cmb.ToString = SeviyelerDataGridView.Rows(0).Cells(8).Value Then
                     ComboBox9.SelectedItem = cmb
                 End If
             Next
 
             For Each cmb As Object In ComboBox10.Items
-                If cmb.ToString.Contains(SeviyelerDataGridView.Rows(0).Cells(9).Value) Then
+                If cmb.ToString = SeviyelerDataGridView.Rows(0).Cells(9).Value Then
                     ComboBox10.SelectedItem = cmb
                 End If
             Next
 
             For Each cmb As Object In ComboBox11.Items
-                If cmb.ToString.Contains(SeviyelerDataGridView.Rows(0).Cells(10).Value) Then
+                If cmb.ToString = SeviyelerDataGridView.Rows(0).Cells(10).Value Then
                     ComboBox11.SelectedItem = cmb
                 End If
             Next
 
             For Each cmb As Object In ComboBox12.Items
-                If cmb.ToString.Contains(SeviyelerDataGridView.Rows(0).Cells(11).Value) Then
+                If cmb.ToString = SeviyelerDataGridView.Rows(0).Cells(11).Value Then
                     ComboBox12.SelectedItem = cmb
                 End If
             Next
@@ -209,7 +207,7 @@ Partial Public Class Form4
 
         SeviyelerTableAdapter.tumunusil()
         ' The typed Text is saved, not the SelectedItem, so any text typed into an editable box is
-        ' stored as is. On load it is matched back by substring.
+        ' stored as is. On load it is matched back by equal text.
         SeviyelerTableAdapter.Insert(ComboBox1.Text,
                                      ComboBox2.Text,
                                      ComboBox3.Text,

@@ -16,6 +16,8 @@ Public Class Form5
         OpenFD.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
         OpenFD.Title = "Excel Dosyanizi Seciniz"
         OpenFD.Filter = "Dosya Formati (*.xlsx;*.xls)|*.xlsx;*.xls"
+        ' The dialog puts the current directory back, the folder where the databases are found.
+        OpenFD.RestoreDirectory = True
 
         Dim r As DialogResult
         r = OpenFD.ShowDialog()
@@ -124,7 +126,14 @@ Public Class Form5
         ExcelObj.Visible = False
         Dim XlBook As Object = ExcelObj.Workbooks.Add 'Excel dosyamızı ekliyoruz
         Dim XlSheet As Object = XlBook.Worksheets(1) 'Dosyamızda hangi sayfayı açacağımızı belirtiyoruz.
-        ExcelObj.Workbooks.Open(Trim(TextBox1.Text))
+        ' A file that can't be opened (moved, locked) quits Excel before the error is shown.
+        Try
+            ExcelObj.Workbooks.Open(Trim(TextBox1.Text))
+        Catch
+            ExcelObj.Workbooks.Close()
+            ExcelObj.Quit()
+            Throw
+        End Try
 
         DataGridView1.Rows.Clear()
 
@@ -487,16 +496,16 @@ Public Class Form5
             ' grid, which is only refilled after this loop. Two rows with the same bilsem number
             ' in one Excel file are therefore both inserted, even when skip or update is chosen.
             If ogrencivarmi(numarasi) = False Or RadioButton3.Checked = True Then
-                ' Substring(0, 149) keeps 149 characters. For example, a 200-character name is
-                ' stored as 149. diger is not shortened.
+                ' Substring(0, 150) keeps 150 characters. For example, a 200-character name is
+                ' stored as 150. diger is not shortened.
                 If Len(adi) > 150 Then
-                    adi = adi.Substring(0, 149)
+                    adi = adi.Substring(0, 150)
                 End If
                 If Len(gunu) > 150 Then
-                    gunu = gunu.Substring(0, 149)
+                    gunu = gunu.Substring(0, 150)
                 End If
                 If Len(seviyesi) > 150 Then
-                    seviyesi = seviyesi.Substring(0, 149)
+                    seviyesi = seviyesi.Substring(0, 150)
                 End If
 
 
@@ -527,6 +536,8 @@ Public Class Form5
 
             End If
         Next
+        brs.Close()
+        db.Close()
 
         TextBox1.Text = ""
         DataGridView1.Rows.Clear()

@@ -27,6 +27,10 @@ Namespace DAO
         Public Function OpenRecordset(ByVal name As String) As Recordset
             Return New Recordset(Me, name)
         End Function
+
+        Public Sub Close()
+            Connection.Close()
+        End Sub
     End Class
 
     Public Class Recordset
