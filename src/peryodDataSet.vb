@@ -27,7 +27,7 @@ End Class
 
 Namespace peryodDataSetTableAdapters
 
-    ' data\peryod.mdb under the current directory, the file Form10.4.vb opens too.
+    ' data\peryod.mdb under the current directory, the file Form10.AtamaEski.vb opens too.
     Public MustInherit Class PeryodTableAdapter
         Inherits SqliteTableAdapter
         Protected Sub New()
