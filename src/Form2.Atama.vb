@@ -13,37 +13,36 @@ Partial Public Class Form2
     End Sub
     Function atamayap(ByVal ad As String, ByVal sinif As String, ByVal gun As String, ByVal ders As String, ByVal satir As Integer, ByVal sutun As Integer, ByVal uyar As Char, ByVal ogretmen As String, ByVal brans As String, ByVal sinifdoldur As Boolean)
         Dim hedefatama As String
-        Dim bulunduotokonto As Integer
+        Dim grupsayisi As Integer
         Dim varmi As Boolean
         Dim Dizi1(3) As String
         Dim kontrolmetni As String
-        Dim i, vakitbulunduz, buldum, vakitmevcutdegeri, vakithdsdegeri, mevcutpj As Integer
-        Dim yazdirlimimuameleli As Boolean
-        Dim dogtimatadecme, matadegimtdeqme As Integer
+        Dim i, sayi, buldum, maxmevcut, hdsdegeri, atanan As Integer
+        Dim sutunsayisi, secebilecegi As Integer
 
         ' DataGridView1 layout: Count-4 holds the assigned lesson count, Count-3 the quota, cell 4
         ' the "count/quota" text, and cell 0 the status colour.
-        dogtimatadecme = DataGridView1.Columns.Count
-        matadegimtdeqme = DataGridView1.Rows(satir).Cells(dogtimatadecme - 3).Value
-        mevcutpj = DataGridView1.Rows(satir).Cells(dogtimatadecme - 4).Value
+        sutunsayisi = DataGridView1.Columns.Count
+        secebilecegi = DataGridView1.Rows(satir).Cells(sutunsayisi - 3).Value
+        atanan = DataGridView1.Rows(satir).Cells(sutunsayisi - 4).Value
 
         ' The quota check runs only when uyar is "E". Automatic calls pass "H" and rely on ATAMA
         ' dropping a student from kirmizilar once the name cell is green. The function returns 1
         ' whether or not it assigned.
-        If uyar = "E" AndAlso matadegimtdeqme = mevcutpj Then
+        If uyar = "E" AndAlso secebilecegi = atanan Then
             MsgBox("ÖĞRENCİNİZ ATANMASI GEREKEN MAKSIMUM DERS SAYISINA ULAŞTIĞI İÇİN ATAMANIZ YAPILAMIYOR. DİĞER ATAMALARINI SİLİP BAŞKA DERSLER ATAYABİLİRSİNİZ.")
             Return 1
 
         End If
 
 
-        mevcutpj = mevcutpj + 1
+        atanan = atanan + 1
 
         DataGridView1.Rows(satir).Cells(sutun).Style.BackColor = Renk_Yesil
-        DataGridView1.Rows(satir).Cells(dogtimatadecme - 4).Value = mevcutpj
-        DataGridView1.Rows(satir).Cells(4).Value = mevcutpj & "/" & matadegimtdeqme
+        DataGridView1.Rows(satir).Cells(sutunsayisi - 4).Value = atanan
+        DataGridView1.Rows(satir).Cells(4).Value = atanan & "/" & secebilecegi
 
-        If matadegimtdeqme = mevcutpj Then
+        If secebilecegi = atanan Then
             DataGridView1.Rows(satir).Cells(0).Style.BackColor = Renk_Yesil
 
         End If
@@ -52,16 +51,15 @@ Partial Public Class Form2
         ' text shorter than seven characters makes Substring throw. The key is grade~day~lesson,
         ' and "|groupNo" is appended in column 0 of DataGridView2.
         kontrolmetni = sinif.Substring(0, sinif.Length - 7) & "~" & gun & "~" & ders
-        yazdirlimimuameleli = False
 
         If DataGridView2.Rows.Count = 0 Then
 
-            vakitmevcutdegeri = maxmevcutbul(sinif)
-            vakithdsdegeri = hdsbul(sinif)
+            maxmevcut = maxmevcutbul(sinif)
+            hdsdegeri = hdsbul(sinif)
 
             ' Column order of a group row: key|groupNo, "count/limit", hds value, teacher, branch,
             ' count, limit, group count.
-            DataGridView2.Rows.Add(kontrolmetni & "|1", "1" & "/" & vakitmevcutdegeri, vakithdsdegeri, ogretmen, brans, "1", vakitmevcutdegeri, "1")
+            DataGridView2.Rows.Add(kontrolmetni & "|1", "1" & "/" & maxmevcut, hdsdegeri, ogretmen, brans, "1", maxmevcut, "1")
 
             ' A teacher of "--*" opens Form8 modally with the group's details instead of calling
             ' ogretmenhdsisle. satirno is "0" here because the added row is the only one.
@@ -69,14 +67,14 @@ Partial Public Class Form2
                 Form8.Label8.Text = ders
                 Form8.Label9.Text = sinif
                 Form8.Label10.Text = gun
-                Form8.Label11.Text = vakithdsdegeri
+                Form8.Label11.Text = hdsdegeri
                 Form8.satirno.Text = "0"
                 Form8.grupsayisiguncelle.Text = "H"
                 Form8.yenigrupsayisi.Text = "1"
                 Form8.bakilacakgrup.Text = ""
                 Form8.ShowDialog()
             Else
-                ogretmenhdsisle(ogretmen, brans, vakithdsdegeri, 0, "H", 1, "")
+                ogretmenhdsisle(ogretmen, brans, hdsdegeri, 0, "H", 1, "")
             End If
         Else
 
@@ -92,11 +90,11 @@ Partial Public Class Form2
                     ' Every row of a key carries the total group count in cell 7, so the first
                     ' match is enough to find the last group, "key|n", where n is that count. New
                     ' students always go into that last group.
-                    bulunduotokonto = DataGridView2.Rows(i).Cells(7).Value
-                    If bulunduotokonto = 1 Then
+                    grupsayisi = DataGridView2.Rows(i).Cells(7).Value
+                    If grupsayisi = 1 Then
                         buldum = i
                     Else
-                        hedefatama = kontrolmetni & "|" & bulunduotokonto
+                        hedefatama = kontrolmetni & "|" & grupsayisi
                         For k = 0 To DataGridView2.Rows.Count - 1
                             If Trim(DataGridView2.Rows(k).Cells(0).Value) = hedefatama Then
                                 buldum = k
@@ -108,35 +106,35 @@ Partial Public Class Form2
                     If DataGridView2.Rows(buldum).Cells(5).Value = DataGridView2.Rows(buldum).Cells(6).Value Then
 
                         ' eğer açmamız gereken varmı soruluyor ve grup sayısı güncellenerk açıyoruz
-                        vakitbulunduz = DataGridView2.Rows(buldum).Cells(7).Value
-                        vakitbulunduz = vakitbulunduz + 1
-                        vakitmevcutdegeri = DataGridView2.Rows(buldum).Cells(6).Value
-                        vakithdsdegeri = DataGridView2.Rows(buldum).Cells(2).Value
-                        DataGridView2.Rows.Add(kontrolmetni & "|" & vakitbulunduz, "1" & "/" & vakitmevcutdegeri, vakithdsdegeri, ogretmen, brans, "1", vakitmevcutdegeri, vakitbulunduz)
+                        sayi = DataGridView2.Rows(buldum).Cells(7).Value
+                        sayi = sayi + 1
+                        maxmevcut = DataGridView2.Rows(buldum).Cells(6).Value
+                        hdsdegeri = DataGridView2.Rows(buldum).Cells(2).Value
+                        DataGridView2.Rows.Add(kontrolmetni & "|" & sayi, "1" & "/" & maxmevcut, hdsdegeri, ogretmen, brans, "1", maxmevcut, sayi)
 
                         If ogretmen = "--*" Then
                             Form8.Label8.Text = ders
                             Form8.Label9.Text = sinif
                             Form8.Label10.Text = gun
-                            Form8.Label11.Text = vakithdsdegeri
+                            Form8.Label11.Text = hdsdegeri
                             ' satirno is the index of the row just added.
                             Form8.satirno.Text = DataGridView2.Rows.Count - 1
                             Form8.grupsayisiguncelle.Text = "E"
-                            Form8.yenigrupsayisi.Text = vakitbulunduz
+                            Form8.yenigrupsayisi.Text = sayi
                             Form8.bakilacakgrup.Text = kontrolmetni
                             Form8.ShowDialog()
                         Else
-                            ogretmenhdsisle(ogretmen, brans, vakithdsdegeri, DataGridView2.Rows.Count - 1, "E", vakitbulunduz, kontrolmetni)
+                            ogretmenhdsisle(ogretmen, brans, hdsdegeri, DataGridView2.Rows.Count - 1, "E", sayi, kontrolmetni)
                         End If
 
 
                     Else
-                        vakitmevcutdegeri = DataGridView2.Rows(buldum).Cells(6).Value
-                        vakitbulunduz = DataGridView2.Rows(buldum).Cells(5).Value
+                        maxmevcut = DataGridView2.Rows(buldum).Cells(6).Value
+                        sayi = DataGridView2.Rows(buldum).Cells(5).Value
 
-                        vakitbulunduz = vakitbulunduz + 1
-                        DataGridView2.Rows(buldum).Cells(1).Value = vakitbulunduz & "/" & vakitmevcutdegeri
-                        DataGridView2.Rows(buldum).Cells(5).Value = vakitbulunduz
+                        sayi = sayi + 1
+                        DataGridView2.Rows(buldum).Cells(1).Value = sayi & "/" & maxmevcut
+                        DataGridView2.Rows(buldum).Cells(5).Value = sayi
                     End If
                     Exit For
 
@@ -144,22 +142,22 @@ Partial Public Class Form2
             Next
 
             If varmi = False Then
-                vakitmevcutdegeri = maxmevcutbul(sinif)
-                vakithdsdegeri = hdsbul(sinif)
+                maxmevcut = maxmevcutbul(sinif)
+                hdsdegeri = hdsbul(sinif)
 
-                DataGridView2.Rows.Add(kontrolmetni & "|1", "1" & "/" & vakitmevcutdegeri, vakithdsdegeri, ogretmen, brans, "1", vakitmevcutdegeri, "1")
+                DataGridView2.Rows.Add(kontrolmetni & "|1", "1" & "/" & maxmevcut, hdsdegeri, ogretmen, brans, "1", maxmevcut, "1")
                 If ogretmen = "--*" Then
                     Form8.Label8.Text = ders
                     Form8.Label9.Text = sinif
                     Form8.Label10.Text = gun
-                    Form8.Label11.Text = vakithdsdegeri
+                    Form8.Label11.Text = hdsdegeri
                     Form8.satirno.Text = DataGridView2.Rows.Count - 1
                     Form8.grupsayisiguncelle.Text = "H"
                     Form8.yenigrupsayisi.Text = "1"
                     Form8.bakilacakgrup.Text = ""
                     Form8.ShowDialog()
                 Else
-                    ogretmenhdsisle(ogretmen, brans, vakithdsdegeri, DataGridView2.Rows.Count - 1, "H", 1, "")
+                    ogretmenhdsisle(ogretmen, brans, hdsdegeri, DataGridView2.Rows.Count - 1, "H", 1, "")
                 End If
             End If
 
@@ -180,30 +178,30 @@ Partial Public Class Form2
     End Function
 
     Function atamasil(ByVal ad As String, ByVal sinif As String, ByVal gun As String, ByVal ders As String, ByVal satir As Integer, ByVal sutun As Integer, ByVal sinifdoldur As Boolean)
-        Dim bulunduotokonto As Integer
+        Dim grupsayisi As Integer
         Dim hedefatama As String
         Dim varmi As Boolean
         Dim Dizi1(3) As String
         Dim kontrolmetni As String
-        Dim i, buldum, vakitbulunduz As Integer
-        Dim saat As String
-        Dim hds As String
-        Dim saatahds, vakitmevcutdegeri As Integer
+        Dim i, buldum, sayi As Integer
+        Dim ogretmen As String
+        Dim brans As String
+        Dim grupsaati, maxmevcut As Integer
 
-        Dim ataaramayap As Boolean
+        Dim grupsilindi As Boolean
 
 
-        Dim rowss, yenimevcut, mevcutpj As Integer
+        Dim sutunsayisi, yenimevcut, secebilecegi As Integer
 
-        rowss = DataGridView1.Columns.Count
+        sutunsayisi = DataGridView1.Columns.Count
 
-        yenimevcut = DataGridView1.Rows(satir).Cells(rowss - 4).Value
+        yenimevcut = DataGridView1.Rows(satir).Cells(sutunsayisi - 4).Value
         yenimevcut = yenimevcut - 1
-        mevcutpj = DataGridView1.Rows(satir).Cells(rowss - 3).Value
+        secebilecegi = DataGridView1.Rows(satir).Cells(sutunsayisi - 3).Value
 
         DataGridView1.Rows(satir).Cells(sutun).Style.BackColor = Color.Empty
-        DataGridView1.Rows(satir).Cells(rowss - 4).Value = yenimevcut
-        DataGridView1.Rows(satir).Cells(4).Value = yenimevcut & "/" & mevcutpj
+        DataGridView1.Rows(satir).Cells(sutunsayisi - 4).Value = yenimevcut
+        DataGridView1.Rows(satir).Cells(4).Value = yenimevcut & "/" & secebilecegi
         ' After a removal the student is below quota again, so the name cell always turns red and
         ' "D" mode will queue this student.
         DataGridView1.Rows(satir).Cells(0).Style.BackColor = Renk_Kirmizi
@@ -224,12 +222,12 @@ Partial Public Class Form2
                 varmi = True
 
 
-                bulunduotokonto = DataGridView2.Rows(i).Cells(7).Value
+                grupsayisi = DataGridView2.Rows(i).Cells(7).Value
 
-                If bulunduotokonto = 1 Then
+                If grupsayisi = 1 Then
                     buldum = i
                 Else
-                    hedefatama = kontrolmetni & "|" & bulunduotokonto
+                    hedefatama = kontrolmetni & "|" & grupsayisi
                     For k = 0 To DataGridView2.Rows.Count - 1
                         If Trim(DataGridView2.Rows(k).Cells(0).Value) = hedefatama Then
                             buldum = k
@@ -242,25 +240,25 @@ Partial Public Class Form2
                 ' student joined, because groups are tracked by counts only. A last group holding
                 ' one student is deleted outright.
                 If DataGridView2.Rows(buldum).Cells(5).Value = "1" Then
-                    ataaramayap = True
+                    grupsilindi = True
 
-                    saat = Trim(DataGridView2.Rows(buldum).Cells(3).Value)
-                    hds = Trim(DataGridView2.Rows(buldum).Cells(4).Value)
-                    saatahds = DataGridView2.Rows(buldum).Cells(2).Value
+                    ogretmen = Trim(DataGridView2.Rows(buldum).Cells(3).Value)
+                    brans = Trim(DataGridView2.Rows(buldum).Cells(4).Value)
+                    grupsaati = DataGridView2.Rows(buldum).Cells(2).Value
 
                     DataGridView2.Rows.RemoveAt(buldum)
                     'grup sayısını düşür
 
-                    bulunduotokonto = bulunduotokonto - 1
+                    grupsayisi = grupsayisi - 1
 
                     ' The remaining rows of the key get the lowered group count, so the lookup
                     ' through cell 7 keeps pointing at the real last group. At zero, no rows of
                     ' the key are left to update.
-                    If bulunduotokonto > 0 Then
+                    If grupsayisi > 0 Then
                         For k = 0 To DataGridView2.Rows.Count - 1
                             Dizi1 = Split(Trim(DataGridView2.Rows(k).Cells(0).Value), "|")
                             If Dizi1(0) = kontrolmetni Then
-                                DataGridView2.Rows(k).Cells(7).Value = bulunduotokonto
+                                DataGridView2.Rows(k).Cells(7).Value = grupsayisi
                             End If
                         Next
                     End If
@@ -269,28 +267,28 @@ Partial Public Class Form2
                     Exit For
                 End If
 
-                vakitmevcutdegeri = DataGridView2.Rows(buldum).Cells(6).Value
+                maxmevcut = DataGridView2.Rows(buldum).Cells(6).Value
 
-                vakitbulunduz = DataGridView2.Rows(buldum).Cells(5).Value
-                vakitbulunduz = vakitbulunduz - 1
+                sayi = DataGridView2.Rows(buldum).Cells(5).Value
+                sayi = sayi - 1
 
-                DataGridView2.Rows(buldum).Cells(1).Value = vakitbulunduz & "/" & vakitmevcutdegeri
-                DataGridView2.Rows(buldum).Cells(5).Value = vakitbulunduz
+                DataGridView2.Rows(buldum).Cells(1).Value = sayi & "/" & maxmevcut
+                DataGridView2.Rows(buldum).Cells(5).Value = sayi
                 Exit For
             End If
         Next
 
 
-        ' ataaramayap keeps its default False unless a group row was deleted above.
-        If ataaramayap = True Then
+        ' grupsilindi keeps its default False unless a group row was deleted above.
+        If grupsilindi = True Then
             If DataGridView3.Rows.Count > 0 Then
                 For i = 0 To DataGridView3.Rows.Count - 1
                     ' Cells 0 and 1 of DataGridView3 are matched against the deleted group's
                     ' teacher and branch. Cell 3 drops by the deleted group's hours.
-                    If Trim(DataGridView3.Rows(i).Cells(0).Value) = saat And Trim(DataGridView3.Rows(i).Cells(1).Value) = hds Then
-                        vakitbulunduz = DataGridView3.Rows(i).Cells(3).Value
-                        vakitbulunduz = vakitbulunduz - saatahds
-                        DataGridView3.Rows(i).Cells(3).Value = vakitbulunduz
+                    If Trim(DataGridView3.Rows(i).Cells(0).Value) = ogretmen And Trim(DataGridView3.Rows(i).Cells(1).Value) = brans Then
+                        sayi = DataGridView3.Rows(i).Cells(3).Value
+                        sayi = sayi - grupsaati
+                        DataGridView3.Rows(i).Cells(3).Value = sayi
 
                     End If
                 Next
@@ -313,148 +311,148 @@ Partial Public Class Form2
     ''' 1. Returns 0 when no grade text matches or the grid is empty.
     ''' </summary>
     Function maxmevcutbul(ByVal snf As String)
-        Dim vakit As Integer
+        Dim maxmevcut As Integer
         If Kurum_bilgi1DataGridView.Rows.Count > 0 Then
 
             If snf = "12. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(21).Value
-                Return vakit
+                maxmevcut = Kurum_bilgi1DataGridView.Rows(0).Cells(21).Value
+                Return maxmevcut
             End If
 
             If snf = "11. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(20).Value
-                Return vakit
+                maxmevcut = Kurum_bilgi1DataGridView.Rows(0).Cells(20).Value
+                Return maxmevcut
             End If
 
             If snf = "10. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(19).Value
-                Return vakit
+                maxmevcut = Kurum_bilgi1DataGridView.Rows(0).Cells(19).Value
+                Return maxmevcut
             End If
 
             If snf = "9. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(18).Value
-                Return vakit
+                maxmevcut = Kurum_bilgi1DataGridView.Rows(0).Cells(18).Value
+                Return maxmevcut
             End If
 
             If snf = "8. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(17).Value
-                Return vakit
+                maxmevcut = Kurum_bilgi1DataGridView.Rows(0).Cells(17).Value
+                Return maxmevcut
             End If
 
             If snf = "7. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(16).Value
-                Return vakit
+                maxmevcut = Kurum_bilgi1DataGridView.Rows(0).Cells(16).Value
+                Return maxmevcut
             End If
 
             If snf = "6. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(15).Value
-                Return vakit
+                maxmevcut = Kurum_bilgi1DataGridView.Rows(0).Cells(15).Value
+                Return maxmevcut
             End If
 
             If snf = "5. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(14).Value
-                Return vakit
+                maxmevcut = Kurum_bilgi1DataGridView.Rows(0).Cells(14).Value
+                Return maxmevcut
             End If
 
             If snf = "4. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(13).Value
-                Return vakit
+                maxmevcut = Kurum_bilgi1DataGridView.Rows(0).Cells(13).Value
+                Return maxmevcut
             End If
 
             If snf = "3. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(12).Value
-                Return vakit
+                maxmevcut = Kurum_bilgi1DataGridView.Rows(0).Cells(12).Value
+                Return maxmevcut
             End If
 
             If snf = "2. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(11).Value
-                Return vakit
+                maxmevcut = Kurum_bilgi1DataGridView.Rows(0).Cells(11).Value
+                Return maxmevcut
             End If
 
             If snf = "1. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(34).Value
-                Return vakit
+                maxmevcut = Kurum_bilgi1DataGridView.Rows(0).Cells(34).Value
+                Return maxmevcut
             End If
 
         End If
-        Return vakit
+        Return maxmevcut
     End Function
     ''' <summary>
     ''' Same lookup for the hds value. Columns 22 to 32 serve grades 2 to 12, and column 35 serves
     ''' grade 1. Returns 0 when nothing matches.
     ''' </summary>
     Function hdsbul(ByVal snf As String)
-        Dim vakit As Integer
+        Dim hds As Integer
         If Kurum_bilgi1DataGridView.Rows.Count > 0 Then
 
             If snf = "12. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(32).Value
-                Return vakit
+                hds = Kurum_bilgi1DataGridView.Rows(0).Cells(32).Value
+                Return hds
             End If
 
             If snf = "11. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(31).Value
-                Return vakit
+                hds = Kurum_bilgi1DataGridView.Rows(0).Cells(31).Value
+                Return hds
             End If
 
             If snf = "10. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(30).Value
-                Return vakit
+                hds = Kurum_bilgi1DataGridView.Rows(0).Cells(30).Value
+                Return hds
             End If
 
             If snf = "9. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(29).Value
-                Return vakit
+                hds = Kurum_bilgi1DataGridView.Rows(0).Cells(29).Value
+                Return hds
             End If
 
             If snf = "8. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(28).Value
-                Return vakit
+                hds = Kurum_bilgi1DataGridView.Rows(0).Cells(28).Value
+                Return hds
             End If
 
             If snf = "7. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(27).Value
-                Return vakit
+                hds = Kurum_bilgi1DataGridView.Rows(0).Cells(27).Value
+                Return hds
             End If
 
             If snf = "6. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(26).Value
-                Return vakit
+                hds = Kurum_bilgi1DataGridView.Rows(0).Cells(26).Value
+                Return hds
             End If
 
             If snf = "5. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(25).Value
-                Return vakit
+                hds = Kurum_bilgi1DataGridView.Rows(0).Cells(25).Value
+                Return hds
             End If
 
             If snf = "4. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(24).Value
-                Return vakit
+                hds = Kurum_bilgi1DataGridView.Rows(0).Cells(24).Value
+                Return hds
             End If
 
             If snf = "3. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(23).Value
-                Return vakit
+                hds = Kurum_bilgi1DataGridView.Rows(0).Cells(23).Value
+                Return hds
             End If
 
             If snf = "2. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(22).Value
-                Return vakit
+                hds = Kurum_bilgi1DataGridView.Rows(0).Cells(22).Value
+                Return hds
             End If
 
             If snf = "1. SINIF" Then
-                vakit = Kurum_bilgi1DataGridView.Rows(0).Cells(35).Value
-                Return vakit
+                hds = Kurum_bilgi1DataGridView.Rows(0).Cells(35).Value
+                Return hds
             End If
 
         End If
-        Return vakit
+        Return hds
     End Function
 
     Function ATAMA(ByVal nasil As Char)
-        Dim vakitbulunduz(5) As String
-        Dim vakitetmenler As String
-        Dim yazmaktvakit As Boolean
+        Dim parcalar(5) As String
+        Dim uygunogretmen As String
+        Dim atamayapildi As Boolean
 
         Dim I, J As Integer
         Dim sutunsayisi As Integer
@@ -541,7 +539,7 @@ Partial Public Class Form2
 
         While kirmizilar.Rows.Count > 0 And degis = True
 
-            yazmaktvakit = False
+            atamayapildi = False
 
             ' Walks kirmizilar backward so that RemoveAt(i) only shifts rows that have already
             ' been visited.
@@ -550,17 +548,17 @@ Partial Public Class Form2
 
                 bulunankirmizisecimi = kirmizilar.Rows(i).Cells(0).Value
 
-                vakitetmenler = enuygunogretmenbul(bulunankirmizisecimi)
+                uygunogretmen = enuygunogretmenbul(bulunankirmizisecimi)
 
-                If vakitetmenler <> "YOK" Then
+                If uygunogretmen <> "YOK" Then
 
 
                     ' Parts 0, 1 and 2 go to atamayap as teacher, branch and lesson.
-                    vakitbulunduz = Split(vakitetmenler, "~")
+                    parcalar = Split(uygunogretmen, "~")
                     ' bakilansecim is the slot column tried in this round. It cycles from
                     ' secimbasi to secimsonu.
-                    atamayap(Trim(DataGridView1.Rows(bulunankirmizisecimi).Cells(1).Value), Trim(DataGridView1.Rows(bulunankirmizisecimi).Cells(2).Value), Trim(DataGridView1.Rows(bulunankirmizisecimi).Cells(3).Value), vakitbulunduz(2), bulunankirmizisecimi, bakilansecim, "H", vakitbulunduz(0), vakitbulunduz(1), False)
-                    yazmaktvakit = True
+                    atamayap(Trim(DataGridView1.Rows(bulunankirmizisecimi).Cells(1).Value), Trim(DataGridView1.Rows(bulunankirmizisecimi).Cells(2).Value), Trim(DataGridView1.Rows(bulunankirmizisecimi).Cells(3).Value), parcalar(2), bulunankirmizisecimi, bakilansecim, "H", parcalar(0), parcalar(1), False)
+                    atamayapildi = True
                     If DataGridView1.Rows(bulunankirmizisecimi).Cells(0).Style.BackColor = Renk_Yesil Then
                         kirmizilar.Rows.RemoveAt(i)
                     End If
@@ -580,7 +578,7 @@ Partial Public Class Form2
 
             ' Stops once more than one full cycle of slot columns passes with no assignment. With
             ' secimbasi 5 and secimsonu 8, that is five idle rounds in a row.
-            If yazmaktvakit = False Then
+            If atamayapildi = False Then
                 saymakirmizi = saymakirmizi + 1
                 If saymakirmizi > secimsonu - secimbasi + 1 Then
                     degis = False

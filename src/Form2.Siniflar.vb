@@ -3,34 +3,34 @@ Partial Public Class Form2
 
     Function enuygunogretmenbul(dgv1satirno As Integer)
         Dim sira As Integer
-        Dim y_sira As Integer
+        Dim ogretmensira As Integer
         Dim dersuygun As String = "YOK"
-        Dim ucle1234 As String
-        Dim y_id As String
+        Dim ogretmen As String
+        Dim brans As String
         ' "YOK" is returned when the cell is already green or empty, or when either lookup grid
         ' has no rows.
         If DataGridView1.Rows(dgv1satirno).Cells(bakilansecim).Style.BackColor <> Renk_Yesil And Len(DataGridView1.Rows(dgv1satirno).Cells(bakilansecim).Value) > 0 And Ogretmen_dersDataGridView.Rows.Count > 0 And DataGridView3.Rows.Count > 0 Then
-            Dim dgv4kodu As String
+            Dim derskodu As String
             Dim kalanhds As Integer
             Dim maxhds As Integer
-            Dim dersekub As Integer
+            Dim dershds As Integer
             Dim dgv1sinif As String = Trim(DataGridView1.Rows(dgv1satirno).Cells(2).Value)
-            dgv4kodu = Trim(DataGridView1.Rows(dgv1satirno).Cells(bakilansecim).Value)
+            derskodu = Trim(DataGridView1.Rows(dgv1satirno).Cells(bakilansecim).Value)
             ' Course hours come from the second-to-last column of DataGridView1.
-            dersekub = DataGridView1.Rows(dgv1satirno).Cells(DataGridView1.Columns.Count - 2).Value
+            dershds = DataGridView1.Rows(dgv1satirno).Cells(DataGridView1.Columns.Count - 2).Value
             uygunluk.Rows.Clear()
             For sira = 0 To Ogretmen_dersDataGridView.Rows.Count - 1
-                If dgv1sinif = Trim(Ogretmen_dersDataGridView.Rows(sira).Cells(1).Value) And dgv4kodu = Trim(Ogretmen_dersDataGridView.Rows(sira).Cells(2).Value) Then
-                    ucle1234 = Trim(Ogretmen_dersDataGridView.Rows(sira).Cells(0).Value)
-                    y_id = Trim(Ogretmen_dersDataGridView.Rows(sira).Cells(3).Value)
-                    For y_sira = 0 To DataGridView3.Rows.Count - 1
-                        If Trim(DataGridView3.Rows(y_sira).Cells(0).Value) = ucle1234 And Trim(DataGridView3.Rows(y_sira).Cells(1).Value) = y_id Then
-                            maxhds = DataGridView3.Rows(y_sira).Cells(2).Value
-                            kalanhds = DataGridView3.Rows(y_sira).Cells(3).Value
+                If dgv1sinif = Trim(Ogretmen_dersDataGridView.Rows(sira).Cells(1).Value) And derskodu = Trim(Ogretmen_dersDataGridView.Rows(sira).Cells(2).Value) Then
+                    ogretmen = Trim(Ogretmen_dersDataGridView.Rows(sira).Cells(0).Value)
+                    brans = Trim(Ogretmen_dersDataGridView.Rows(sira).Cells(3).Value)
+                    For ogretmensira = 0 To DataGridView3.Rows.Count - 1
+                        If Trim(DataGridView3.Rows(ogretmensira).Cells(0).Value) = ogretmen And Trim(DataGridView3.Rows(ogretmensira).Cells(1).Value) = brans Then
+                            maxhds = DataGridView3.Rows(ogretmensira).Cells(2).Value
+                            kalanhds = DataGridView3.Rows(ogretmensira).Cells(3).Value
                             ' A pair qualifies only if hours already assigned plus this course's
                             ' hours stay within the limit. With limit 20 and 18 assigned, a 2-hour
                             ' course fits and a 3-hour one does not.
-                            If kalanhds + dersekub <= maxhds Then uygunluk.Rows.Add(ucle1234, y_id, kalanhds)
+                            If kalanhds + dershds <= maxhds Then uygunluk.Rows.Add(ogretmen, brans, kalanhds)
                         End If
                     Next
                 End If
@@ -41,7 +41,7 @@ Partial Public Class Form2
                 If uygunluk.Rows.Count = 1 Then
                     ' The result is "column0~column3~course code" from the matching
                     ' Ogretmen_dersDataGridView row.
-                    dersuygun = Trim(uygunluk.Rows(0).Cells(0).Value) & "~" & Trim(uygunluk.Rows(0).Cells(1).Value) & "~" & dgv4kodu
+                    dersuygun = Trim(uygunluk.Rows(0).Cells(0).Value) & "~" & Trim(uygunluk.Rows(0).Cells(1).Value) & "~" & derskodu
                 Else
                     min = uygunluk.Rows(0).Cells(2).Value
                     minindex = 0
@@ -53,7 +53,7 @@ Partial Public Class Form2
                             minindex = sira
                         End If
                     Next
-                    dersuygun = Trim(uygunluk.Rows(minindex).Cells(0).Value) & "~" & Trim(uygunluk.Rows(minindex).Cells(1).Value) & "~" & dgv4kodu
+                    dersuygun = Trim(uygunluk.Rows(minindex).Cells(0).Value) & "~" & Trim(uygunluk.Rows(minindex).Cells(1).Value) & "~" & derskodu
                 End If
             End If
         End If
@@ -89,7 +89,7 @@ Partial Public Class Form2
         Dim sinif As String
         Dim bulundu As Boolean
         Dim sinifduzey As Integer
-        Dim Sabit(200) As String
+        Dim secilenler(200) As String
         Dim seckodu As String
         Dim kodicin As String
         Dim derskodu As String
@@ -126,7 +126,7 @@ Partial Public Class Form2
                 kodicin = ""
                 For index = secimbasi To secimsonu
                     If DataGridView1.Rows(sirano).Cells(index).Style.BackColor = Renk_Yesil Then
-                        Sabit(uniq) = Trim(DataGridView1.Rows(sirano).Cells(index).Value)
+                        secilenler(uniq) = Trim(DataGridView1.Rows(sirano).Cells(index).Value)
                         uniq = uniq + 1
                         If kodicin = "" Then
                             kodicin = Trim(DataGridView1.Rows(sirano).Cells(index).Value)
@@ -153,7 +153,7 @@ Partial Public Class Form2
                             ' somewhere in its code list. The section may hold extra codes, and a
                             ' student with no selected codes matches any section with the same
                             ' key.
-                            If aynimi(Trim(siniftut.Rows(index).Cells(2).Value), Sabit, uniq) = True Then
+                            If aynimi(Trim(siniftut.Rows(index).Cells(2).Value), secilenler, uniq) = True Then
                                 maxhds = siniftut.Rows(index).Cells(4).Value
                                 kalanhds = siniftut.Rows(index).Cells(3).Value
                                 ' Column 3 holds the students placed so far and column 4 the
@@ -200,7 +200,7 @@ Partial Public Class Form2
                 sinif = sinifkodu & "|" & Trim(siniftut.Rows(index).Cells(1).Value)
                 gunsaati = Trim(siniftut.Rows(index).Cells(2).Value)
                 sinifuzunluk = 0
-                sinifuzunluk = CountCharacter(gunsaati, CChar("~"))
+                sinifuzunluk = CountCharacter(gunsaati, "~"c)
                 durumu = Split(gunsaati, "~")
                 gunsaati = ""
                 saatyeri = Split(sinifkodu, "~")
@@ -240,9 +240,9 @@ Partial Public Class Form2
                 End If
             Next
         End If
-        Dim sinch(5) As String
-        Dim sinif_y(10) As String
-        Dim derssdzy(10) As String
+        Dim grupparcalari(5) As String
+        Dim kodparcalari(10) As String
+        Dim anahtarparcalari(10) As String
         dersadlari.Rows.Clear()
         sinifdersicin.Rows.Clear()
         kuyrugu1ler.Rows.Clear()
@@ -257,11 +257,11 @@ Partial Public Class Form2
                     For sirano = 0 To DataGridView2.Rows.Count - 1
                         If Trim(DataGridView2.Rows(sirano).Cells(3).Value) = seckodu And Trim(DataGridView2.Rows(sirano).Cells(4).Value) = kodicin Then
                             dersay = DataGridView2.Rows(sirano).Cells(2).Value
-                            sinch = Split(Trim(DataGridView2.Rows(sirano).Cells(0).Value), "|")
-                            derssdzy = Split(sinch(0), "~")
+                            grupparcalari = Split(Trim(DataGridView2.Rows(sirano).Cells(0).Value), "|")
+                            anahtarparcalari = Split(grupparcalari(0), "~")
                             ' derskodu keeps the first and third "~" parts of the text before "|"
                             ' in column 0, so that text needs at least three parts.
-                            derskodu = derssdzy(0) & "~" & derssdzy(2)
+                            derskodu = anahtarparcalari(0) & "~" & anahtarparcalari(2)
                             uniq = 1
                             ' uniq counts up from 1 while derssay returns a positive value for the
                             ' candidate code, stopping at the first number for which it returns
@@ -270,11 +270,11 @@ Partial Public Class Form2
                                 uniq = uniq + 1
                             Loop
                             derskodu = derskodu & "~" & uniq
-                            sinif_y = Split(derskodu, "~")
+                            kodparcalari = Split(derskodu, "~")
                             ' Long codes are shortened for the short-name column. "MAT~FIZ~1" has
                             ' a first part "MAT~FIZ" of seven characters, so it becomes "MAT~F~1".
-                            If Len(sinif_y(0) & "~" & sinif_y(1)) > 5 Then
-                                durumicin = derskodu.Substring(0, 5) & "~" & sinif_y(2)
+                            If Len(kodparcalari(0) & "~" & kodparcalari(1)) > 5 Then
+                                durumicin = derskodu.Substring(0, 5) & "~" & kodparcalari(2)
                             Else
                                 durumicin = derskodu
                             End If
@@ -327,13 +327,13 @@ Partial Public Class Form2
 
                 seckodu = sinifdersatamatut.Rows(sirano).Cells(1).Value
                 maxhds = CInt(sinifdersatamatut.Rows(sirano).Cells(2).Value)
-                sinch = Split(seckodu, "|")
-                sinifuzunluk = CountCharacter(seckodu, CChar("|"))
+                grupparcalari = Split(seckodu, "|")
+                sinifuzunluk = CountCharacter(seckodu, "|"c)
                 kodicin = ""
                 For index = 0 To sinifuzunluk
                     ' Each item is replaced by the uygundersibul result for this section's hour
                     ' value. An empty result aborts the run.
-                    bulunanders = uygundersibul(sinch(index), maxhds)
+                    bulunanders = uygundersibul(grupparcalari(index), maxhds)
                     If Len(bulunanders) = 0 Then
                         MsgBox("Ders Adı Bulunurken Hata Oluştu")
                         Return 1
@@ -397,9 +397,9 @@ Partial Public Class Form2
         Return kapasite
     End Function
     Function dersadiekle(ders As String, kisa As String, hds As Integer, kuyruk As Integer, maxhds As Integer)
-        Dim ucle(10) As String
-        Dim uniqsay As Integer
-        Dim dersucle As String
+        Dim parcalar(10) As String
+        Dim sira As Integer
+        Dim sinifders As String
         Dim bulundu As Boolean
         ' dersadlari keeps the first short name and hours seen for a code; later calls with the
         ' same code change nothing there.
@@ -407,45 +407,45 @@ Partial Public Class Form2
             dersadlari.Rows.Add(ders, kisa, hds)
         Else
             bulundu = False
-            For uniqsay = 0 To dersadlari.Rows.Count - 1
-                If Trim(dersadlari.Rows(uniqsay).Cells(0).Value) = ders Then
+            For sira = 0 To dersadlari.Rows.Count - 1
+                If Trim(dersadlari.Rows(sira).Cells(0).Value) = ders Then
                     bulundu = True
                     Exit For
                 End If
             Next
             If bulundu = False Then dersadlari.Rows.Add(ders, kisa, hds)
         End If
-        ucle = Split(ders, "~")
-        dersucle = ucle(0) + "~" + ucle(1)
+        parcalar = Split(ders, "~")
+        sinifders = parcalar(0) + "~" + parcalar(1)
         ' Codes numbered above 1 go to sinifdersicin, and first-numbered codes go to kuyrugu1ler.
         ' Each list holds each full code once.
         If kuyruk > 1 Then
             If sinifdersicin.Rows.Count = 0 Then
-                sinifdersicin.Rows.Add(dersucle, ders, maxhds, "0")
+                sinifdersicin.Rows.Add(sinifders, ders, maxhds, "0")
             Else
                 bulundu = False
-                For uniqsay = 0 To sinifdersicin.Rows.Count - 1
-                    If Trim(sinifdersicin.Rows(uniqsay).Cells(1).Value) = ders Then
+                For sira = 0 To sinifdersicin.Rows.Count - 1
+                    If Trim(sinifdersicin.Rows(sira).Cells(1).Value) = ders Then
                         bulundu = True
                         Exit For
                     End If
 
                 Next
-                If bulundu = False Then sinifdersicin.Rows.Add(dersucle, ders, maxhds, "0")
+                If bulundu = False Then sinifdersicin.Rows.Add(sinifders, ders, maxhds, "0")
             End If
         Else
             If kuyrugu1ler.Rows.Count = 0 Then
-                kuyrugu1ler.Rows.Add(dersucle, ders, maxhds)
+                kuyrugu1ler.Rows.Add(sinifders, ders, maxhds)
             Else
                 bulundu = False
-                For uniqsay = 0 To kuyrugu1ler.Rows.Count - 1
-                    If Trim(kuyrugu1ler.Rows(uniqsay).Cells(1).Value) = ders Then
+                For sira = 0 To kuyrugu1ler.Rows.Count - 1
+                    If Trim(kuyrugu1ler.Rows(sira).Cells(1).Value) = ders Then
                         bulundu = True
                         Exit For
                     End If
 
                 Next
-                If bulundu = False Then kuyrugu1ler.Rows.Add(dersucle, ders, maxhds)
+                If bulundu = False Then kuyrugu1ler.Rows.Add(sinifders, ders, maxhds)
             End If
 
         End If
