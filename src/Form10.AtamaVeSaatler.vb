@@ -4,14 +4,12 @@ Partial Public Class Form10
     ''' <summary>
     ''' Splits the hour count of course dersid into timetable blocks. Each block becomes one row in
     ''' tabloatamatut holding atamaindex, sodid and the block length. The rule is as many 2-hour
-    ''' blocks as fit, plus one 1-hour block when the count is odd. For example, hk = 7 adds four
-    ''' rows with lengths 2, 2, 2, 1 and moves atamaindex on by 4.
+    ''' blocks as fit, plus one 1-hour block when the count is odd. For example, saatsayisi = 7 adds
+    ''' four rows with lengths 2, 2, 2, 1 and moves atamaindex on by 4.
     ''' </summary>
     Public Function tablo_atama_isle(ByVal sodid As String, ByVal dersid As String)
-        ' flag is not read anywhere in this method.
-        Dim flag As Boolean = False
-        Dim i As Integer, t As Integer
-        Dim hk As Integer
+        Dim i As Integer
+        Dim saatsayisi As Integer
         If dgvders.Rows.Count > 0 Then
             ' The loop has no early exit, so if several rows carry the same id, the value from the
             ' last matching row is the one used.
@@ -19,51 +17,34 @@ Partial Public Class Form10
                 ' Only the cell value is trimmed. The dersid argument is compared as passed, so
                 ' padding on the caller's side prevents a match.
                 If Trim(dgvders.Rows(i).Cells(0).Value) = dersid Then
-                    ' If no row matches, hk keeps its default of 0 and the method adds no rows.
-                    hk = dgvders.Rows(i).Cells(3).Value
+                    ' If no row matches, saatsayisi keeps its default of 0 and the method adds no
+                    ' rows.
+                    saatsayisi = dgvders.Rows(i).Cells(3).Value
                 End If
             Next
         End If
         ' Counts of 1 and 2 fit in a single block, so one row carries the whole count.
-        If hk = 1 Or hk = 2 Then
-            tabloatamatut.Rows.Add(atamaindex, sodid, hk)
+        If saatsayisi = 1 Or saatsayisi = 2 Then
+            tabloatamatut.Rows.Add(atamaindex, sodid, saatsayisi)
             ' atamaindex is a form-level counter. It continues from its value before this call and
             ' grows by one for every row added, never by one per course.
             atamaindex = atamaindex + 1
         End If
-        ' Each branch below adds hk \ 2 rows of "2" and, when hk is odd, a final "1" row. Odd
-        ' counts therefore always end with the short block.
-        If hk = 3 Then
+        ' Each branch below adds saatsayisi \ 2 rows of "2" and, when saatsayisi is odd, a final
+        ' "1" row. Odd counts therefore always end with the short block.
+        If saatsayisi = 3 Then
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
             atamaindex = atamaindex + 1
             tabloatamatut.Rows.Add(atamaindex, sodid, "1")
             atamaindex = atamaindex + 1
         End If
-        If hk = 4 Then
+        If saatsayisi = 4 Then
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
             atamaindex = atamaindex + 1
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
             atamaindex = atamaindex + 1
         End If
-        If hk = 5 Then
-            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
-            atamaindex = atamaindex + 1
-            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
-            atamaindex = atamaindex + 1
-            tabloatamatut.Rows.Add(atamaindex, sodid, "1")
-            atamaindex = atamaindex + 1
-        End If
-        If hk = 6 Then
-            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
-            atamaindex = atamaindex + 1
-            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
-            atamaindex = atamaindex + 1
-            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
-            atamaindex = atamaindex + 1
-        End If
-        If hk = 7 Then
-            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
-            atamaindex = atamaindex + 1
+        If saatsayisi = 5 Then
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
             atamaindex = atamaindex + 1
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
@@ -71,9 +52,7 @@ Partial Public Class Form10
             tabloatamatut.Rows.Add(atamaindex, sodid, "1")
             atamaindex = atamaindex + 1
         End If
-        If hk = 8 Then
-            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
-            atamaindex = atamaindex + 1
+        If saatsayisi = 6 Then
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
             atamaindex = atamaindex + 1
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
@@ -81,9 +60,7 @@ Partial Public Class Form10
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
             atamaindex = atamaindex + 1
         End If
-        If hk = 9 Then
-            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
-            atamaindex = atamaindex + 1
+        If saatsayisi = 7 Then
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
             atamaindex = atamaindex + 1
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
@@ -93,9 +70,7 @@ Partial Public Class Form10
             tabloatamatut.Rows.Add(atamaindex, sodid, "1")
             atamaindex = atamaindex + 1
         End If
-        If hk = 10 Then
-            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
-            atamaindex = atamaindex + 1
+        If saatsayisi = 8 Then
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
             atamaindex = atamaindex + 1
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
@@ -105,9 +80,7 @@ Partial Public Class Form10
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
             atamaindex = atamaindex + 1
         End If
-        If hk = 11 Then
-            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
-            atamaindex = atamaindex + 1
+        If saatsayisi = 9 Then
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
             atamaindex = atamaindex + 1
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
@@ -119,7 +92,33 @@ Partial Public Class Form10
             tabloatamatut.Rows.Add(atamaindex, sodid, "1")
             atamaindex = atamaindex + 1
         End If
-        If hk = 12 Then
+        If saatsayisi = 10 Then
+            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
+            atamaindex = atamaindex + 1
+            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
+            atamaindex = atamaindex + 1
+            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
+            atamaindex = atamaindex + 1
+            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
+            atamaindex = atamaindex + 1
+            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
+            atamaindex = atamaindex + 1
+        End If
+        If saatsayisi = 11 Then
+            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
+            atamaindex = atamaindex + 1
+            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
+            atamaindex = atamaindex + 1
+            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
+            atamaindex = atamaindex + 1
+            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
+            atamaindex = atamaindex + 1
+            tabloatamatut.Rows.Add(atamaindex, sodid, "2")
+            atamaindex = atamaindex + 1
+            tabloatamatut.Rows.Add(atamaindex, sodid, "1")
+            atamaindex = atamaindex + 1
+        End If
+        If saatsayisi = 12 Then
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
             atamaindex = atamaindex + 1
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
@@ -133,7 +132,7 @@ Partial Public Class Form10
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
             atamaindex = atamaindex + 1
         End If
-        If hk = 13 Then
+        If saatsayisi = 13 Then
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
             atamaindex = atamaindex + 1
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
@@ -151,7 +150,7 @@ Partial Public Class Form10
         End If
         ' 14 is the largest count handled. Values above 14, zero or negative add nothing and raise
         ' no error.
-        If hk = 14 Then
+        If saatsayisi = 14 Then
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
             atamaindex = atamaindex + 1
             tabloatamatut.Rows.Add(atamaindex, sodid, "2")
@@ -174,9 +173,9 @@ Partial Public Class Form10
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Validation runs before any write, so an invalid pair leaves every stored value
         ' unchanged.
-        Dim sx As String = giriscikiskontrol()
-        If Len(sx) > 0 Then
-            MsgBox(sx, , "UYARI")
+        Dim hata As String = giriscikiskontrol()
+        If Len(hata) > 0 Then
+            MsgBox(hata, , "UYARI")
             Exit Sub
         End If
         ' SaveSetting writes under the current user's Visual Basic program settings in the

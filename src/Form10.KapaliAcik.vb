@@ -13,7 +13,7 @@ Partial Public Class Form10
         ' This default of all "1" is returned only when gunadi matches none of the names below.
         ' Any text that differs from every tested name, even by one character, leaves every period
         ' open.
-        Dim kapaliacikpaz As String = "1111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111"
+        Dim kapaliacik As String = "1111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111111"
 
         ' Each If is separate, not ElseIf, so every name is tested. The names are all distinct, so
         ' at most one block runs. A matched block replaces the whole code, and every other day
@@ -41,7 +41,7 @@ Partial Public Class Form10
             ' The first day block sits at offset 0, so saat comes first and zeros follow. The
             ' zeros must make the total 112 marks; a wrong count shifts or truncates later days
             ' for whoever reads the code.
-            kapaliacikpaz = saat + "000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000"
+            kapaliacik = saat + "000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000"
         End If
 
         ' The Ö session reads the same layout from NumericUpDown15 to NumericUpDown28, two per
@@ -59,7 +59,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = saat + "000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000"
+            kapaliacik = saat + "000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000"
         End If
         ' The A session reads the same layout from NumericUpDown29 to NumericUpDown42, two per
         ' day.
@@ -76,7 +76,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = saat + "000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000"
+            kapaliacik = saat + "000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000"
         End If
 
 
@@ -95,7 +95,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "0000000000000000" + saat + "00000000000000000000000000000000000000000000000000000000000000000000000000000000"
+            kapaliacik = "0000000000000000" + saat + "00000000000000000000000000000000000000000000000000000000000000000000000000000000"
         End If
         If gunadi = "SALI Ö" Then
             baslangic = NumericUpDown17.Value
@@ -110,7 +110,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "0000000000000000" + saat + "00000000000000000000000000000000000000000000000000000000000000000000000000000000"
+            kapaliacik = "0000000000000000" + saat + "00000000000000000000000000000000000000000000000000000000000000000000000000000000"
         End If
         If gunadi = "SALI A" Then
             baslangic = NumericUpDown31.Value
@@ -125,7 +125,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "0000000000000000" + saat + "00000000000000000000000000000000000000000000000000000000000000000000000000000000"
+            kapaliacik = "0000000000000000" + saat + "00000000000000000000000000000000000000000000000000000000000000000000000000000000"
         End If
         ' The third day block starts at offset 32. The zeros before and after saat must sum to 96,
         ' just as in every other block.
@@ -142,7 +142,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "00000000000000000000000000000000" + saat + "0000000000000000000000000000000000000000000000000000000000000000"
+            kapaliacik = "00000000000000000000000000000000" + saat + "0000000000000000000000000000000000000000000000000000000000000000"
         End If
         If gunadi = "ÇARŞAMBA Ö" Then
             baslangic = NumericUpDown19.Value
@@ -157,7 +157,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "00000000000000000000000000000000" + saat + "0000000000000000000000000000000000000000000000000000000000000000"
+            kapaliacik = "00000000000000000000000000000000" + saat + "0000000000000000000000000000000000000000000000000000000000000000"
         End If
         If gunadi = "ÇARŞAMBA A" Then
             baslangic = NumericUpDown33.Value
@@ -172,7 +172,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "00000000000000000000000000000000" + saat + "0000000000000000000000000000000000000000000000000000000000000000"
+            kapaliacik = "00000000000000000000000000000000" + saat + "0000000000000000000000000000000000000000000000000000000000000000"
         End If
         ' The fourth day block starts at offset 48, with equal padding of 48 zeros on each side.
         If gunadi = "PERŞEMBE S" Then
@@ -188,7 +188,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "000000000000000000000000000000000000000000000000" + saat + "000000000000000000000000000000000000000000000000"
+            kapaliacik = "000000000000000000000000000000000000000000000000" + saat + "000000000000000000000000000000000000000000000000"
         End If
         If gunadi = "PERŞEMBE Ö" Then
             baslangic = NumericUpDown21.Value
@@ -203,7 +203,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "000000000000000000000000000000000000000000000000" + saat + "000000000000000000000000000000000000000000000000"
+            kapaliacik = "000000000000000000000000000000000000000000000000" + saat + "000000000000000000000000000000000000000000000000"
         End If
         If gunadi = "PERŞEMBE A" Then
             baslangic = NumericUpDown35.Value
@@ -218,7 +218,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "000000000000000000000000000000000000000000000000" + saat + "000000000000000000000000000000000000000000000000"
+            kapaliacik = "000000000000000000000000000000000000000000000000" + saat + "000000000000000000000000000000000000000000000000"
         End If
         ' The fifth day block starts at offset 64. The zeros before and after saat must sum to 96,
         ' just as in every other block.
@@ -235,7 +235,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "0000000000000000000000000000000000000000000000000000000000000000" + saat + "00000000000000000000000000000000"
+            kapaliacik = "0000000000000000000000000000000000000000000000000000000000000000" + saat + "00000000000000000000000000000000"
         End If
         If gunadi = "CUMA Ö" Then
             baslangic = NumericUpDown23.Value
@@ -250,7 +250,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "0000000000000000000000000000000000000000000000000000000000000000" + saat + "00000000000000000000000000000000"
+            kapaliacik = "0000000000000000000000000000000000000000000000000000000000000000" + saat + "00000000000000000000000000000000"
         End If
         If gunadi = "CUMA A" Then
             baslangic = NumericUpDown37.Value
@@ -265,7 +265,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "0000000000000000000000000000000000000000000000000000000000000000" + saat + "00000000000000000000000000000000"
+            kapaliacik = "0000000000000000000000000000000000000000000000000000000000000000" + saat + "00000000000000000000000000000000"
         End If
         ' The sixth day block starts at offset 80. The zeros before and after saat must sum to 96,
         ' just as in every other block.
@@ -282,7 +282,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "00000000000000000000000000000000000000000000000000000000000000000000000000000000" + saat + "0000000000000000"
+            kapaliacik = "00000000000000000000000000000000000000000000000000000000000000000000000000000000" + saat + "0000000000000000"
         End If
         If gunadi = "CUMARTESİ Ö" Then
             baslangic = NumericUpDown25.Value
@@ -297,7 +297,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "00000000000000000000000000000000000000000000000000000000000000000000000000000000" + saat + "0000000000000000"
+            kapaliacik = "00000000000000000000000000000000000000000000000000000000000000000000000000000000" + saat + "0000000000000000"
         End If
         If gunadi = "CUMARTESİ A" Then
             baslangic = NumericUpDown39.Value
@@ -312,7 +312,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "00000000000000000000000000000000000000000000000000000000000000000000000000000000" + saat + "0000000000000000"
+            kapaliacik = "00000000000000000000000000000000000000000000000000000000000000000000000000000000" + saat + "0000000000000000"
         End If
         ' The last day block starts at offset 96, so saat ends the code and nothing follows it.
         If gunadi = "PAZAR S" Then
@@ -328,7 +328,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000" + saat
+            kapaliacik = "000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000" + saat
         End If
         If gunadi = "PAZAR Ö" Then
             baslangic = NumericUpDown27.Value
@@ -343,7 +343,7 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000" + saat
+            kapaliacik = "000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000" + saat
         End If
         If gunadi = "PAZAR A" Then
             baslangic = NumericUpDown41.Value
@@ -358,11 +358,11 @@ Partial Public Class Form10
 
                 End If
             Next
-            kapaliacikpaz = "000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000" + saat
+            kapaliacik = "000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000000" + saat
         End If
         ' Only the matched day can contain "1" marks. An unmatched name returns the all-open
         ' default instead of an all-closed code.
-        Return kapaliacikpaz
+        Return kapaliacik
 
 
     End Function

@@ -12,17 +12,17 @@ Public Class Form8
 
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
 
-        Dim value As String
+        Dim ogretmen As String
         ' Needs a selected row; CurrentRow is Nothing when the grid is empty.
-        value = Trim(DataGridView3.CurrentRow.Cells(0).Value)
-        Dim value2 As String
-        value2 = Trim(DataGridView3.CurrentRow.Cells(1).Value)
+        ogretmen = Trim(DataGridView3.CurrentRow.Cells(0).Value)
+        Dim brans As String
+        brans = Trim(DataGridView3.CurrentRow.Cells(1).Value)
         Dim hds As Integer
         hds = CInt(Label11.Text)
 
         ' Off-screen labels must hold numeric text or CInt throws; CChar keeps only the first
         ' character.
-        Form2.ogretmenhdsisle(value, value2, hds, CInt(satirno.Text), CChar(grupsayisiguncelle.Text), CInt(yenigrupsayisi.Text), bakilacakgrup.Text)
+        Form2.ogretmenhdsisle(ogretmen, brans, hds, CInt(satirno.Text), CChar(grupsayisiguncelle.Text), CInt(yenigrupsayisi.Text), bakilacakgrup.Text)
 
         Me.Close()
 
