@@ -440,55 +440,46 @@ Public Class Form5
         End If
 
         ' The database file is resolved from the current directory, not the executable's folder.
-        Dim connectionstr As String = My.Computer.FileSystem.CurrentDirectory + "\bilsem_data.MDB"
+        Dim veritabani As String = My.Computer.FileSystem.CurrentDirectory + "\bilsem_data.MDB"
         Dim obj_DBEngine As New DAO.DBEngine
         Dim db As DAO.Database
-        db = obj_DBEngine.OpenDatabase(connectionstr)
-        Dim adlar(10) As DAO.Field
+        db = obj_DBEngine.OpenDatabase(veritabani)
+        Dim alanlar(10) As DAO.Field
         Dim brs As DAO.Recordset
-        Dim isleminilet As Boolean
         Dim dongu As Integer
-        Dim bosluk As Integer
-        Dim ayniidekiler As Integer
+        Dim atlananlar As Integer
+        Dim yenikayitlar As Integer
         Dim guncellenenler As Integer
         Dim adi As String
-        Dim seviyesi As String
-        Dim gunu As String
-        Dim diger As String
+        Dim dersgunu As String
+        Dim sinifi As String
+        Dim secimleri As String
         Dim miktar As Integer
         Dim numarasi As String
-        Dim sayi As Integer
 
-        isleminilet = False
-
-        sayi = DataGridView1.Rows.Count
-
-        ayniidekiler = 0
+        yenikayitlar = 0
         guncellenenler = 0
-        bosluk = 0
+        atlananlar = 0
 
         ExcelBekle.Visible = True
         ExcelBekle.Refresh()
 
-        ' This writes through DAO straight to the ogrenciler table. Only adlar 0 to 5 are used, in
-        ' the field order set here.
+        ' This writes through DAO straight to the ogrenciler table. Only alanlar 0 to 5 are used,
+        ' in the field order set here.
         brs = db.OpenRecordset("ogrenciler")
-        adlar(0) = brs.Fields("adi_soyadi")
-        adlar(1) = brs.Fields("sinifi")
-        adlar(2) = brs.Fields("ders_gunu")
-        adlar(3) = brs.Fields("secimleri")
-        adlar(4) = brs.Fields("miktar")
-        adlar(5) = brs.Fields("numarasi")
+        alanlar(0) = brs.Fields("adi_soyadi")
+        alanlar(1) = brs.Fields("sinifi")
+        alanlar(2) = brs.Fields("ders_gunu")
+        alanlar(3) = brs.Fields("secimleri")
+        alanlar(4) = brs.Fields("miktar")
+        alanlar(5) = brs.Fields("numarasi")
 
         For dongu = 0 To DataGridView1.Rows.Count - 1
-            ' The variable names do not match their contents. gunu holds the class from cell 2 and
-            ' seviyesi holds the day and period from cell 3. The AddNew block writes gunu to
-            ' sinifi and seviyesi to ders_gunu, so keep these pairs together when renaming.
             numarasi = Trim(DataGridView1.Rows(dongu).Cells(0).Value)
             adi = Trim(DataGridView1.Rows(dongu).Cells(1).Value)
-            gunu = Trim(DataGridView1.Rows(dongu).Cells(2).Value)
-            seviyesi = Trim(DataGridView1.Rows(dongu).Cells(3).Value)
-            diger = Trim(DataGridView1.Rows(dongu).Cells(4).Value)
+            sinifi = Trim(DataGridView1.Rows(dongu).Cells(2).Value)
+            dersgunu = Trim(DataGridView1.Rows(dongu).Cells(3).Value)
+            secimleri = Trim(DataGridView1.Rows(dongu).Cells(4).Value)
             ' The count text is converted to Integer on assignment.
             miktar = Trim(DataGridView1.Rows(dongu).Cells(5).Value)
 
@@ -497,40 +488,37 @@ Public Class Form5
             ' in one Excel file are therefore both inserted, even when skip or update is chosen.
             If ogrencivarmi(numarasi) = False Or RadioButton3.Checked = True Then
                 ' Substring(0, 150) keeps 150 characters. For example, a 200-character name is
-                ' stored as 150. diger is not shortened.
+                ' stored as 150. secimleri is not shortened.
                 If Len(adi) > 150 Then
                     adi = adi.Substring(0, 150)
                 End If
-                If Len(gunu) > 150 Then
-                    gunu = gunu.Substring(0, 150)
+                If Len(sinifi) > 150 Then
+                    sinifi = sinifi.Substring(0, 150)
                 End If
-                If Len(seviyesi) > 150 Then
-                    seviyesi = seviyesi.Substring(0, 150)
+                If Len(dersgunu) > 150 Then
+                    dersgunu = dersgunu.Substring(0, 150)
                 End If
 
 
                 brs.AddNew()
-                adlar(0).Value = adi
-                adlar(1).Value = gunu
-                adlar(2).Value = seviyesi
-                adlar(3).Value = diger
-                adlar(4).Value = miktar
-                adlar(5).Value = numarasi
+                alanlar(0).Value = adi
+                alanlar(1).Value = sinifi
+                alanlar(2).Value = dersgunu
+                alanlar(3).Value = secimleri
+                alanlar(4).Value = miktar
+                alanlar(5).Value = numarasi
                 brs.Update()
-                ' Despite its name, ayniidekiler counts inserted rows and is reported as the
-                ' new-student total.
-                ayniidekiler = ayniidekiler + 1
+                yenikayitlar = yenikayitlar + 1
             Else
 
                 ' When RadioButton3 is checked, this branch is never reached, because every row
                 ' takes the insert path.
                 If RadioButton1.Checked = True Then
-                    bosluk = bosluk + 1
+                    atlananlar = atlananlar + 1
                 End If
 
                 If RadioButton2.Checked = True Then
-                    ' Here seviyesi carries the day and period text and gunu carries the class.
-                    Me.OgrencilerTableAdapter.guncelle(seviyesi, diger, miktar, adi, gunu, numarasi)
+                    Me.OgrencilerTableAdapter.guncelle(dersgunu, secimleri, miktar, adi, sinifi, numarasi)
                     guncellenenler = guncellenenler + 1
                 End If
 
@@ -542,7 +530,7 @@ Public Class Form5
         TextBox1.Text = ""
         DataGridView1.Rows.Clear()
         ExcelBekle.Visible = False
-        MsgBox("YENİ KAYDEDİLEN ÖĞRENCİ SAYISI : " & ayniidekiler & vbCr & "GÜNCELLENEN ÖĞRENCİ SAYISI : " & guncellenenler & vbCr & "ATLANAN (KAYIT EDİLMEYEN) ÖĞRENCİ SAYISI : " & bosluk, , "ISLEM SONUCU")
+        MsgBox("YENİ KAYDEDİLEN ÖĞRENCİ SAYISI : " & yenikayitlar & vbCr & "GÜNCELLENEN ÖĞRENCİ SAYISI : " & guncellenenler & vbCr & "ATLANAN (KAYIT EDİLMEYEN) ÖĞRENCİ SAYISI : " & atlananlar, , "ISLEM SONUCU")
 
         Me.OgrencilerTableAdapter.Fill(Me.Bilsem_dataDataSet1.ogrenciler)
         ' After an import the list is sorted by number. Load, delete and manual add sort it by
