@@ -486,7 +486,7 @@ Partial Public Class Form2
         tablokaydet(Atama_sinif_dersTableAdapter, sinifdersatamatut)
         tablokaydet(Atama_ogretmen_dersTableAdapter, ogretmenatamatut)
         tablokaydet(Atama_ders_adlariTableAdapter, dersadlari)
-        MsgBox("ATAMALARINIZ BAŞARIYLA KAYDEDİLDİ", 0, "İŞLEM BAŞARILI")
+        MsgBox("ATAMALARINIZ BAŞARIYLA KAYDEDİLDİ", MsgBoxStyle.OkOnly, "İŞLEM BAŞARILI")
     End Sub
 
     Private Sub tablokaydet(ByVal adapter As SqliteTableAdapter, ByVal grid As DataGridView)

@@ -225,7 +225,7 @@ Partial Public Class Form4
         MebbisTableAdapter.tumunusil()
         MebbisTableAdapter.Insert(TextBox1.Text, TextBox2.Text)
 
-        MsgBox("VERİLERİNİZ BAŞARIYLA KAYDEDİLDİ", 0, "İŞLEM BAŞARILI")
+        MsgBox("VERİLERİNİZ BAŞARIYLA KAYDEDİLDİ", MsgBoxStyle.OkOnly, "İŞLEM BAŞARILI")
     End Sub
 
     Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
@@ -233,7 +233,7 @@ Partial Public Class Form4
         ' A name made only of spaces counts as empty. The same trimmed name is used for the
         ' duplicate check and the insert.
         If Len(Trim(TextBox6.Text)) = 0 Then
-            MsgBox("          Ders Adini Yazmamissiniz. Lutfen Yukaridaki Kutucuga Yeni Eklemek Istediginiz Dersin Adini Yaziniz.", 0, "UYARI")
+            MsgBox("          Ders Adini Yazmamissiniz. Lutfen Yukaridaki Kutucuga Yeni Eklemek Istediginiz Dersin Adini Yaziniz.", MsgBoxStyle.OkOnly, "UYARI")
             Exit Sub
         End If
 
@@ -247,7 +247,7 @@ Partial Public Class Form4
 
                     ' The message shows the text as typed, while the comparison used the trimmed
                     ' text.
-                    MsgBox("          " & TextBox6.Text & " Adli Ders Sistemde Zaten Kayitlidir.", 0, "UYARI")
+                    MsgBox("          " & TextBox6.Text & " Adli Ders Sistemde Zaten Kayitlidir.", MsgBoxStyle.OkOnly, "UYARI")
                     Exit Sub
                 End If
             Next
@@ -258,7 +258,7 @@ Partial Public Class Form4
         Verilen_derslerTableAdapter.Fill(Bilsem_dataDataSet1.verilen_dersler)
         Verilen_derslerDataGridView.Sort(Verilen_derslerDataGridView.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
 
-        MsgBox("          " & TextBox6.Text & " Adli Ders Sisteme Basariyla Eklendi.", 0, "Islem Basarili")
+        MsgBox("          " & TextBox6.Text & " Adli Ders Sisteme Basariyla Eklendi.", MsgBoxStyle.OkOnly, "Islem Basarili")
         ' The box is cleared only after the message, so the message still shows the name.
         TextBox6.Text = ""
     End Sub
@@ -268,26 +268,25 @@ Partial Public Class Form4
         ' With no rows there is no current row to read.
         If Verilen_derslerDataGridView.Rows.Count = 0 Then Exit Sub
 
-        ' Style 4 shows Yes/No buttons, and 7 is the value returned for No. Declining leaves the
-        ' table untouched.
-        If MsgBox("          " & Verilen_derslerDataGridView.CurrentRow.Cells(0).Value & " Ders Adiniz Kalici Olarak Silinecektir. Devam Edip Silme Islemini Onayliyor Musunuz?", 4, "SILME ONAYI") = 7 Then Exit Sub
+        ' Declining leaves the table untouched.
+        If MsgBox("          " & Verilen_derslerDataGridView.CurrentRow.Cells(0).Value & " Ders Adiniz Kalici Olarak Silinecektir. Devam Edip Silme Islemini Onayliyor Musunuz?", MsgBoxStyle.YesNo, "SILME ONAYI") = vbNo Then Exit Sub
         ' Deletion is by course name, taken from the selected row. The add handler refuses
         ' duplicate names, so one name is expected to match one row.
         Verilen_derslerTableAdapter.dersegoresil(Verilen_derslerDataGridView.CurrentRow.Cells(0).Value)
         Verilen_derslerTableAdapter.Fill(Bilsem_dataDataSet1.verilen_dersler)
         Verilen_derslerDataGridView.Sort(Verilen_derslerDataGridView.Columns(0), System.ComponentModel.ListSortDirection.Ascending)
-        MsgBox("          Ders Adiniz Sistemden Basariyla Silindi.", 0, "Islem Basarili")
+        MsgBox("          Ders Adiniz Sistemden Basariyla Silindi.", MsgBoxStyle.OkOnly, "Islem Basarili")
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
         If Verilen_derslerDataGridView.Rows.Count = 0 Then Exit Sub
 
-        If MsgBox("          Sisteme Kayitli Tum Ders Adlari Kalici Olarak Silinecektir. Devam Edip Silme Islemini Onayliyor Musunuz?", 4, "SILME ONAYI") = 7 Then Exit Sub
+        If MsgBox("          Sisteme Kayitli Tum Ders Adlari Kalici Olarak Silinecektir. Devam Edip Silme Islemini Onayliyor Musunuz?", MsgBoxStyle.YesNo, "SILME ONAYI") = vbNo Then Exit Sub
         ' Removes every course. No sort is applied afterwards because the reloaded list is empty.
         Verilen_derslerTableAdapter.tumunusil()
         Verilen_derslerTableAdapter.Fill(Bilsem_dataDataSet1.verilen_dersler)
-        MsgBox("          Tum Ders Adlariniz Sistemden Basariyla Silindi.", 0, "Islem Basarili")
+        MsgBox("          Tum Ders Adlariniz Sistemden Basariyla Silindi.", MsgBoxStyle.OkOnly, "Islem Basarili")
 
 
     End Sub
