@@ -1,7 +1,3 @@
-Imports Microsoft.Office
-Imports System.Data.OleDb
-Imports Microsoft.Office.Interop
-Imports Microsoft.VisualBasic
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
