@@ -199,7 +199,6 @@ Partial Public Class Form2
                 sinifkodu = Trim(siniftut.Rows(index).Cells(0).Value)
                 sinif = sinifkodu & "|" & Trim(siniftut.Rows(index).Cells(1).Value)
                 gunsaati = Trim(siniftut.Rows(index).Cells(2).Value)
-                sinifuzunluk = 0
                 sinifuzunluk = CountCharacter(gunsaati, "~"c)
                 durumu = Split(gunsaati, "~")
                 gunsaati = ""

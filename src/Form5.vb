@@ -19,11 +19,8 @@ Public Class Form5
         ' The dialog puts the current directory back, the folder where the databases are found.
         OpenFD.RestoreDirectory = True
 
-        Dim r As DialogResult
-        r = OpenFD.ShowDialog()
-
         ' Only an OK result replaces the path. Cancelling keeps the file chosen before.
-        If r = Windows.Forms.DialogResult.OK And OpenFD.CheckFileExists And OpenFD.CheckPathExists Then
+        If OpenFD.ShowDialog() = Windows.Forms.DialogResult.OK And OpenFD.CheckFileExists And OpenFD.CheckPathExists Then
             TextBox1.Text = OpenFD.FileName
         End If
     End Sub
